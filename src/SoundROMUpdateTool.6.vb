@@ -1,0 +1,47 @@
+Partial Public Class SoundROMUpdateTool
+    Inherits System.Windows.Forms.Form
+
+    Public Function Set_ReadOut(demo_number As String, SoundROM_size As String, SoundROM_path As String)
+        Dim A, B, C As String
+        A = ""
+        B = ""
+        C = ""
+
+        A = ArrComboBox_path(demo_number).Text
+        Dim lines() As String = System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
+        For Each line As String In lines
+            If (line.IndexOf("Demo" & demo_number) >= 0) Then
+                ' The path is the text after a fixed 26-character prefix, and the last line
+                ' containing "DemoN" wins. If no line matches, C stays empty.
+                C = line.Substring(26)
+            End If
+        Next
+        ' A selection that differs from the saved configuration blocks the read-back, so the form
+        ' never shows an unsaved path.
+        If (A <> C) Then
+            MessageBox.Show("Please save before read/compare.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Return Nothing
+        End If
+
+        If (ArrComboBox_path(demo_number).Text = "") Then
+            MessageBox.Show("Please write SoundROM at first.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        ElseIf (ArrComboBox_path(demo_number).Text = "-----") Then
+            MessageBox.Show("Please write SoundROM at first.", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        Else
+            ReadOut.DemoNumber.Text = ProjectName(demo_number)
+            ReadOut.StartAddress.Text = Project_Address(demo_number)
+            ReadOut.SoundROMSize.Text = SoundROM_size
+            ReadOut.OriginalPath.Text = SoundROM_path
+            ReadOut.StorePath.Text = ".\ReadOut\SoundROM" & demo_number & ".bin"
+            ' Resets both result indicators so an earlier comparison's colours don't carry over.
+            ReadOut.Size_check.BackColor = Color.White
+            ReadOut.Data_check.BackColor = Color.White
+
+            ReadOut.Show()
+        End If
+        ' Always returns Nothing, so callers learn nothing from the result.
+        Return Nothing
+    End Function
+
+
+End Class

@@ -1,0 +1,109 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
+Partial Public Class SoundROMUpdateTool
+    Inherits System.Windows.Forms.Form
+
+    'Windows Form デザイナーで必要です。
+    Private components As System.ComponentModel.IContainer
+    Public demo_number As String
+    '-----------------------------------------------------------------
+    '<<Preset>>      Preset
+    '-----------------------------------------------------------------
+    '<<UPDATE>>
+    ''' <summary>
+    ''' Typed Object rather than String, so any value can be stored and nothing is type-checked at
+    ''' compile time. A conversion is needed wherever a string is expected.
+    ''' </summary>
+    Public playlist_DIPSW As Object()
+    Public playlist_ADRS As Object()
+    Public set_Demo_playlist As String
+    '------------------------
+    '-------------------------
+    '-------------------------
+    ''' <summary>
+    ''' A single String, not an array, so only one preset's volume choice can be held at a time.
+    ''' </summary>
+    Public vol_demo_number As String
+    Public set_Demo_vol As String
+    Public set_path_browse As String
+    Public PlaylistMode As String
+    ''' <summary>
+    ''' Object-typed and Private. Members reached through these are resolved at run time, so a wrong
+    ''' member name fails only when that line runs.
+    ''' </summary>
+    Dim SoundROMInfo As Object
+    Dim TimeStampInfo As Object
+    Dim SoundROMSizeInfo As Object
+    Dim NumOfSentenceInfo As Object
+    Dim NumOfPhraseInfo As Object
+
+    '---------------------------------
+    Public ArrComboBox_path() As ComboBox
+    Public ArrTextBox_playlist_CH0() As TextBox
+    Public ArrTextBox_playlist_CH1() As TextBox
+    Dim ArrTextBox_TimeStamp() As TextBox
+    Dim ArrTextBox_SoundROMSize() As TextBox
+    Dim ArrTextBox_Sentences() As TextBox
+    Dim ArrTextBox_Phrases() As TextBox
+
+    ''' <summary>
+    ''' Three volume groups exist: CH0, CH1, and one with no channel suffix. Code using one group
+    ''' does not update the others.
+    ''' </summary>
+    Dim ArrComboBox_Vol_CH0() As ComboBox
+    Dim ArrComboBox_Vol_CH1() As ComboBox
+    Dim ArrComboBox_Vol() As ComboBox
+    Dim ArrComboBox_Speed() As ComboBox
+    Dim ArrComboBox_Pitch() As ComboBox
+
+    '------------------------------------------------------------
+    Friend WithEvents ReadOut3 As System.Windows.Forms.Button
+    Friend WithEvents ReadOut4 As System.Windows.Forms.Button
+    Friend WithEvents ReadOut5 As System.Windows.Forms.Button
+    Friend WithEvents ReadOut6 As System.Windows.Forms.Button
+    ''' <summary>
+    ''' Each preset has one pitch box and one speed box but two volume boxes.
+    ''' </summary>
+    Friend WithEvents Combobox0_SelectPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox0_SelectSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents Label71 As System.Windows.Forms.Label
+    Friend WithEvents Label72 As System.Windows.Forms.Label
+    Friend WithEvents Combobox1_SelectPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox1_SelectSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents Label73 As System.Windows.Forms.Label
+    Friend WithEvents Label74 As System.Windows.Forms.Label
+    Friend WithEvents Combobox2_SelectPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox2_SelectSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents Label75 As System.Windows.Forms.Label
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents Combobox3_SelectPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox3_SelectSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents Combobox4_SelectPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox4_SelectSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents Combobox5_SelectPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox5_SelectSpeed As System.Windows.Forms.ComboBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' Only preset 6 carries the _CH0 suffix on its pitch and speed boxes. Any code that builds
+    ''' these names from the preset number must handle it apart.
+    ''' </summary>
+    Friend WithEvents Combobox6_SelectPitch_CH0 As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox6_SelectSpeed_CH0 As System.Windows.Forms.ComboBox
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    ''' <summary>
+    ''' A second run of seven buttons, numbered 8 to 14, so it is offset by eight from the preset
+    ''' numbers.
+    ''' </summary>
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents Button9 As System.Windows.Forms.Button
+    Friend WithEvents Button10 As System.Windows.Forms.Button
+    Friend WithEvents Button11 As System.Windows.Forms.Button
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Button14 As System.Windows.Forms.Button
+End Class
