@@ -94,8 +94,8 @@ Partial Public Class SoundROMUpdateTool
     End Sub
 
     ''' <summary>
-    ''' Returns, in order: formatted time stamp, file length in bytes, stored ROM size, sentences,
-    ''' phrases, font sets. This order differs from the byte order of the trailer, so callers must
+    ''' Returns, in order: formatted time stamp, file length in bytes, sentences, phrases, stored
+    ''' ROM size, font sets. This order differs from the byte order of the trailer, so callers must
     ''' unpack by position.
     ''' </summary>
     Public Function Get_ROMinfo(SoundROMPath As String) As Tuple(Of String, Long, Integer, Integer, Integer, Integer)
@@ -124,7 +124,7 @@ Partial Public Class SoundROMUpdateTool
 
         fs.Close()
 
-        Return Tuple.Create(TimeStamp_cast, len, SoundROMSize, Sentences, Phrases, Fontsets)
+        Return Tuple.Create(TimeStamp_cast, len, Sentences, Phrases, SoundROMSize, Fontsets)
     End Function
 
     ''' <summary>

@@ -9,12 +9,6 @@ Partial Public Class SoundROMUpdateTool
     '<<Preset>>      Preset
     '-----------------------------------------------------------------
     '<<UPDATE>>
-    ''' <summary>
-    ''' Typed Object rather than String, so any value can be stored and nothing is type-checked at
-    ''' compile time. A conversion is needed wherever a string is expected.
-    ''' </summary>
-    Public playlist_DIPSW As Object()
-    Public playlist_ADRS As Object()
     Public set_Demo_playlist As String
     '------------------------
     '-------------------------
