@@ -1,0 +1,98 @@
+Imports System.Reflection
+
+''' <summary>
+''' Each test runs in a fresh temporary folder laid out like the built program's (tools/,
+''' tools_init/, ReadOut/), which becomes the current directory. The program's forms are reached
+''' through their default instances, as the program reaches them, and the message boxes and file
+''' dialogs it shows are answered from the queue of replies.
+''' </summary>
+Public MustInherit Class ProgramFolder
+    Implements IDisposable
+
+    Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "soundrom-" & Guid.NewGuid().ToString("N"))
+    ''' <summary>The text of every message box shown, in order.</summary>
+    Protected ReadOnly Said As New List(Of String)
+    ''' <summary>A button caption for a message box ("OK" when empty), a file path for a file dialog.</summary>
+    Protected ReadOnly Replies As New Queue(Of String)
+    Private ReadOnly StartFolder As String = Environment.CurrentDirectory
+    Private ReadOnly Answerer As New Timer With {.Interval = 50}
+    Private ReadOnly Answered As New HashSet(Of Form)
+
+    Protected Sub New()
+        Dim built = GetType(ProgramFolder).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().First(Function(a) a.Key = "ProgramFolder").Value
+        For Each name In {"tools", "tools_init", "ReadOut"}
+            FileIO.FileSystem.CopyDirectory(Path.Combine(built, name), Path.Combine(Folder, name))
+        Next
+        Environment.CurrentDirectory = Folder
+        AddHandler Answerer.Tick, AddressOf Answer
+        Answerer.Start()
+    End Sub
+
+    Protected ReadOnly Property Main As SoundROMUpdateTool
+        Get
+            Return SoundROM_Uodate_Tool_rev001.My.MyProject.Forms.SoundROMUpdateTool
+        End Get
+    End Property
+
+    Private Sub Answer(sender As Object, e As EventArgs)
+        For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not Answered.Contains(f)).ToArray()
+            Select Case dialog.GetType().Name
+                Case "MessageBoxForm"
+                    Answered.Add(dialog)
+                    Said.Add(CStr(dialog.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialog)))
+                    Dim caption = If(Replies.Count > 0, Replies.Dequeue(), "OK")
+                    AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = caption).PerformClick()
+                Case "DialogForm"
+                    Answered.Add(dialog)
+                    AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Replies.Dequeue()
+                    AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+            End Select
+        Next
+    End Sub
+
+    Private Shared Function AllControls(parent As Control) As IEnumerable(Of Control)
+        Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
+    End Function
+
+    ''' <summary>Writes a text file, making its folder.</summary>
+    Protected Sub WriteFile(name As String, ParamArray lines As String())
+        Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Folder, name)))
+        File.WriteAllLines(Path.Combine(Folder, name), lines)
+    End Sub
+
+    ''' <summary>
+    ''' A sound ROM of the given length whose trailer (the last 32 bytes) holds phrases, sentences,
+    ''' font sets, the stored size and the build time where the program reads them.
+    ''' </summary>
+    Protected Function WriteRom(name As String, length As Integer, phrases As Integer, sentences As Integer, Optional stamp As Integer = 1700000000) As String
+        Dim data(length - 1) As Byte
+        For i = 0 To length - 33
+            data(i) = CByte(i Mod 251)
+        Next
+        BitConverter.GetBytes(phrases).CopyTo(data, length - 32)
+        BitConverter.GetBytes(sentences).CopyTo(data, length - 24)
+        BitConverter.GetBytes(length).CopyTo(data, length - 8)
+        BitConverter.GetBytes(stamp).CopyTo(data, length - 4)
+        Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Folder, name)))
+        File.WriteAllBytes(Path.Combine(Folder, name), data)
+        Return Path.Combine(Folder, name)
+    End Function
+
+    ''' <summary>The time stamp as the main window shows it.</summary>
+    Protected Shared Function Shown(stamp As Integer) As String
+        Return DateTimeOffset.FromUnixTimeSeconds(stamp).ToLocalTime().ToString("yyyy/MM/dd HH:mm:ss")
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Answerer.Dispose()
+        With SoundROM_Uodate_Tool_rev001.My.MyProject.Forms
+            .set_playlist = Nothing
+            .parameter = Nothing
+            .ReadOut = Nothing
+            .Additional_SoundROM_Update = Nothing
+            .SoundROMUpdateTool = Nothing
+        End With
+        Environment.CurrentDirectory = StartFolder
+        Directory.Delete(Folder, True)
+    End Sub
+End Class
