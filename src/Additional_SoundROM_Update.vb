@@ -307,9 +307,9 @@ Public Class Additional_SoundROM_Update
     Private Sub GoUpdate(sender As Object, e As EventArgs) Handles Button_GoUpdate.Click
 
         Dim tempplaylistpath As String = AdditionalUpdateFolder_Path & NewSoundROMFolder & "\"
-        ' The playlist path is derived from the ROM path, and Replace changes every occurrence of
-        ' "ROMImage" and "bin", including those in folder names.
-        Dim beforeplaylistpath As String = Text_NewPath.Text.Replace("ROMImage", "PlayList").Replace("bin", "txt")
+        ' The playlist path is derived from the ROM path: every "ROMImage" becomes "PlayList",
+        ' including those in folder names, and the extension becomes .txt.
+        Dim beforeplaylistpath As String = Path.ChangeExtension(Text_NewPath.Text.Replace("ROMImage", "PlayList"), "txt")
 
         If compare_result = "True" Then
 

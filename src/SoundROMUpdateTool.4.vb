@@ -32,7 +32,7 @@ Partial Public Class SoundROMUpdateTool
 
             ' The playlist is found by swapping folder and extension. For example
             ' ...\ROMImage\demo.bin becomes ...\PlayList\demo.txt.
-            Dim playlist_path As String = ROM_Path(demo_number).Replace("ROMImage", "PlayList").Replace("bin", "txt")
+            Dim playlist_path As String = Path.ChangeExtension(ROM_Path(demo_number).Replace("ROMImage", "PlayList"), "txt")
 
             'SoundROM file info.
             SoundROMInfo = Get_ROMinfo(ROM_Path(demo_number))

@@ -376,7 +376,7 @@ Partial Public Class SoundROMUpdateTool
         If File.Exists(WaddRom) = False Then
             MessageBox.Show("No " & ProjectName(demo_number) & " SoundROM.Error Code:E5001", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
-        ElseIf File.Exists(WaddRom.Replace("ROMImage", "PlayList").Replace("bin", "txt")) = False Then
+        ElseIf File.Exists(Path.ChangeExtension(WaddRom.Replace("ROMImage", "PlayList"), "txt")) = False Then
             MessageBox.Show("No " & ProjectName(demo_number) & " Playlist.Error Code:E5002", "Warning", MessageBoxButtons.OK, MessageBoxIcon.Warning)
             Exit Sub
         End If
@@ -419,14 +419,13 @@ Partial Public Class SoundROMUpdateTool
         MessageBox.Show("Back to default seeting, OK to delete existing setting?", "Check",
                         MessageBoxButtons.YesNoCancel, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
 
-        ' The ReadOut folder is emptied before the answer is checked, so this happens on Yes, No
-        ' and Cancel alike.
-        Dim strFiles = System.IO.Directory.GetFiles(".\ReadOut\")
-        For Each filename As String In strFiles
-            File.Delete(filename)
-        Next
-
+        ' Only Yes changes anything: the ReadOut folder is emptied and the tools folder restored.
         If (result = DialogResult.Yes) Then
+            Dim strFiles = System.IO.Directory.GetFiles(".\ReadOut\")
+            For Each filename As String In strFiles
+                File.Delete(filename)
+            Next
+
             ' The tools folder is deleted recursively and replaced by a copy of tools_init. The
             ' running tool must be restarted to pick up the copied files.
             System.IO.Directory.Delete(".\tools", True)

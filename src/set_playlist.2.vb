@@ -5,7 +5,7 @@ Partial Public Class set_playlist
     ''' This builds the two check box arrays and resolves demo_number. The button handlers and the
     ''' refresh below index into both, so this has to run before them.
     ''' </summary>
-    Private Sub set_playlist_Load(sender As Object, e As EventArgs)
+    Private Sub set_playlist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Dim ArrStrDemo() As String = {"Demo0", "Demo1", "Demo2", "Demo3", "Demo4", "Demo5", Nothing, Nothing}
         ArrStrDemo(6) = "Demo6"

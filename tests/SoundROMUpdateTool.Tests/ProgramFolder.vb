@@ -34,6 +34,11 @@ Public MustInherit Class ProgramFolder
         End Get
     End Property
 
+    ''' <summary>Clicks a button of the main window by its name, as the user does (some are Protected).</summary>
+    Protected Sub Click(name As String)
+        DirectCast(Main.Controls.Find(name, True).Single(), Button).PerformClick()
+    End Sub
+
     Private Sub Answer(sender As Object, e As EventArgs)
         For Each dialog In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not Answered.Contains(f)).ToArray()
             Select Case dialog.GetType().Name
