@@ -31,7 +31,7 @@ Partial Public Class SoundROMUpdateTool
             ReadOut.DemoNumber.Text = ProjectName(demo_number)
             ReadOut.StartAddress.Text = Project_Address(demo_number)
             ReadOut.SoundROMSize.Text = SoundROM_size
-            ReadOut.OriginalPath.Text = SoundROM_path
+            ReadOut.OriginalPath.Text = If(A = PresetSoundRomName(demo_number), PresetSoundRomPath(demo_number), SoundROM_path)
             ReadOut.StorePath.Text = ".\ReadOut\SoundROM" & demo_number & ".bin"
             ' Resets both result indicators so an earlier comparison's colours don't carry over.
             ReadOut.Size_check.BackColor = Color.White

@@ -19,14 +19,32 @@ Public MustInherit Class ProgramFolder
     Private ReadOnly Answered As New HashSet(Of Form)
 
     Protected Sub New()
-        Dim built = GetType(ProgramFolder).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().First(Function(a) a.Key = "ProgramFolder").Value
+        Dim built = BuildFolder("ProgramFolder")
         For Each name In {"tools", "tools_init", "ReadOut"}
             FileIO.FileSystem.CopyDirectory(Path.Combine(built, name), Path.Combine(Folder, name))
+        Next
+        ' The board's stand-ins go into tools/, as the README's start command puts them.
+        For Each stub In Directory.GetFiles(BuildFolder("Stubs"))
+            File.Copy(stub, Path.Combine(Folder, "tools", Path.GetFileName(stub)))
         Next
         Environment.CurrentDirectory = Folder
         AddHandler Answerer.Tick, AddressOf Answer
         Answerer.Start()
     End Sub
+
+    Private Shared Function BuildFolder(key As String) As String
+        Return GetType(ProgramFolder).Assembly.GetCustomAttributes(Of AssemblyMetadataAttribute)().First(Function(a) a.Key = key).Value
+    End Function
+
+    ''' <summary>Lets the forms run until the condition holds (a started script has done its work), or the seconds pass.</summary>
+    Protected Shared Function WaitFor(condition As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
+        Dim limit = DateTime.Now.AddSeconds(seconds)
+        Do Until condition() OrElse DateTime.Now > limit
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Return condition()
+    End Function
 
     Protected ReadOnly Property Main As SoundROMUpdateTool
         Get
@@ -82,6 +100,26 @@ Public MustInherit Class ProgramFolder
         File.WriteAllBytes(Path.Combine(Folder, name), data)
         Return Path.Combine(Folder, name)
     End Function
+
+    Protected Shared ReadOnly Playlist As String() = {"DIPSW_LANG,0", "ROM_ADRS,0x00000000", "PLAY_LIST_CH0,1/3/12/", "PLAY_LIST_CH1,2/",
+        "VOLUME_CH0,0x7D/0x76/0x6E", "VOLUME_CH1,0x7F/0x78/0x70", "SPEED,100/90/110", "PITCH,100/95/105",
+        "STOP_TYPE_CH0,0", "STOP_TYPE_CH1,1", "PAUSE_TYPE_CH0,1", "PAUSE_TYPE_CH1,0", "MUTE_TYPE_CH0,0", "MUTE_TYPE_CH1,1", "REPEAT_CH0,3", "REPEAT_CH1,0xFF"}
+
+    ''' <summary>A ROM kept under a folder whose name holds "bin", with its playlist beside it.</summary>
+    Protected Function RomWithPlaylist() As String
+        WriteFile("roms/robin/PlayList/song.txt", Playlist)
+        Return WriteRom("roms/robin/ROMImage/song.bin", 5000, 4, 3)
+    End Function
+
+    Protected Function Lines(name As String) As String()
+        Return File.ReadAllLines(Path.Combine(Folder, name))
+    End Function
+
+    ''' <summary>The preset pre1 in slot 1's preset folder.</summary>
+    Protected Sub WritePreset1()
+        WriteRom("tools/Preset/PreDemo1/pre1.bin", 1234, 7, 6)
+        WriteFile("tools/Preset/PreDemo1/pre1.txt", "DIPSW_LANG,0", "ROM_ADRS,0x00000000", "VOLUME_CH0,0x7F/0x78/0x70", "VOLUME_CH1,0x00/0x00/0x00", "SPEED,100/75/125", "PITCH,0/0/0")
+    End Sub
 
     ''' <summary>The time stamp as the main window shows it.</summary>
     Protected Shared Function Shown(stamp As Integer) As String

@@ -2,29 +2,14 @@
 Public Class SlotTests
     Inherits ProgramFolder
 
-    Private Shared ReadOnly Playlist As String() = {"DIPSW_LANG,0", "ROM_ADRS,0x00000000", "PLAY_LIST_CH0,1/3/12/", "PLAY_LIST_CH1,2/",
-        "VOLUME_CH0,0x7D/0x76/0x6E", "VOLUME_CH1,0x7F/0x78/0x70", "SPEED,100/90/110", "PITCH,100/95/105",
-        "STOP_TYPE_CH0,0", "STOP_TYPE_CH1,1", "PAUSE_TYPE_CH0,1", "PAUSE_TYPE_CH1,0", "MUTE_TYPE_CH0,0", "MUTE_TYPE_CH1,1", "REPEAT_CH0,3", "REPEAT_CH1,0xFF"}
-
-    ''' <summary>A ROM kept under a folder whose name holds "bin", with its playlist beside it.</summary>
-    Private Function RomWithPlaylist() As String
-        WriteFile("roms/robin/PlayList/song.txt", Playlist)
-        Return WriteRom("roms/robin/ROMImage/song.bin", 5000, 4, 3)
-    End Function
-
     ''' <summary>Slot 0 saved with a custom ROM, slot 1 with a preset available but not chosen.</summary>
     Private Function SavedCustomSlot() As String
         Dim rom = RomWithPlaylist()
         WriteFile("tools/Custom/Demo0/playlist.txt", Playlist)
-        WriteRom("tools/Preset/PreDemo1/pre1.bin", 1234, 7, 6)
-        WriteFile("tools/Preset/PreDemo1/pre1.txt", "DIPSW_LANG,0", "ROM_ADRS,0x00000000", "VOLUME_CH0,0x7F/0x78/0x70", "VOLUME_CH1,0x00/0x00/0x00", "SPEED,100/75/125", "PITCH,0/0/0")
+        WritePreset1()
         File.WriteAllText("tools/config.ini", File.ReadAllText("tools/config.ini").Replace("0x00000000=-----", "0x00000000=" & rom))
         Main.Show()
         Return rom
-    End Function
-
-    Private Function Lines(name As String) As String()
-        Return File.ReadAllLines(Path.Combine(Folder, name))
     End Function
 
     <Fact>
