@@ -32,6 +32,7 @@ Public Class Additional_SoundROM_Update
         Text_ExistSize.Text = Format(Val(SoundROMSizeInfo), "#,###")
         Text_ExistSentence.Text = NumOfSentenceInfo
         Text_ExistPhrase.Text = NumOfPhraseInfo
+        Text_ExistPath.Text = ExistSoundROM_Path
         ' Both folders are relative to the working directory and are separate for each demo slot.
         AdditionalUpdateFolder_Path = (".\tools\NewSoundROM\Demo" + demo_number_add + "\")
         CustomUpdateFolder_Path = (".\tools\Custom\Demo" + demo_number_add + "\")
@@ -100,7 +101,7 @@ Public Class Additional_SoundROM_Update
         Dim Text_ExistPhraseValue As String = Text_ExistPhrase.Text
 
         Dim SoundROM_Existpath As String = SoundROMPath
-        Dim buffer32(New System.IO.FileStream(SoundROM_Existpath, FileMode.Open, FileAccess.Read).Length - 1) As Byte
+        Dim buffer32 As Byte() = File.ReadAllBytes(SoundROM_Existpath)
         Dim Table_offset32 As Integer = BitConverter.ToInt32(buffer32, buffer32.Length - 32)
 
         ' The count is the text box string, converted implicitly, so text that is not a number
@@ -155,7 +156,7 @@ Public Class Additional_SoundROM_Update
 
         Dim SoundROM_Existpath As String = SoundROMPath
 
-        Dim buffer32(New System.IO.FileStream(SoundROM_Existpath, FileMode.Open, FileAccess.Read).Length - 1) As Byte
+        Dim buffer32 As Byte() = File.ReadAllBytes(SoundROM_Existpath)
         Dim Table_offset32 As Integer = BitConverter.ToInt32(buffer32, buffer32.Length - 32)
 
         Dim Data_EventAdrs_org_dec32(Text_NewPhraceValue - 1) As Integer '[Exist path]
@@ -183,6 +184,7 @@ Public Class Additional_SoundROM_Update
         Array.Copy(soundrom_exist, 0, soundrom_exist_part, 0, soundrom_exist_length)
 
         Me.Name = (AdditionalUpdateFolder_Path + "NewEOV_org_part.bin")
+        File.WriteAllBytes(Me.Name, soundrom_exist_part)
 
         Dim soundrom_new_length As Integer = BitConverter.ToInt32(buffer32, EOV_offset_exist_dec_hex)
         Dim soundrom_new_part(soundrom_new_length - 1) As Byte
@@ -198,9 +200,9 @@ Public Class Additional_SoundROM_Update
         ' boundary and resends the already used head of that sector. For example, a length of
         ' 10,000 with 4,096-byte sectors starts at 8,192; with a new size of 20,000 the part is
         ' 11,808 bytes.
-        Dim soundrom_update_part_length As Integer = Text_NewSizeValue - (soundrom_new_length \ CLng(soundrom_new_sector) * soundrom_new_sector)
+        Dim soundrom_update_part_length As Integer = Text_NewSizeValue - ((soundrom_new_length \ CLng(soundrom_new_sector)) * soundrom_new_sector)
         Dim soundrom_update_part(soundrom_update_part_length - 1) As Byte
-        Dim update_startadress As Integer = (soundrom_new_length \ CLng(soundrom_new_sector) * soundrom_new_sector)
+        Dim update_startadress As Integer = ((soundrom_new_length \ CLng(soundrom_new_sector)) * soundrom_new_sector)
 
         Array.Copy(soundrom_exist, update_startadress, soundrom_update_part, 0, soundrom_update_part_length)
 
@@ -230,13 +232,13 @@ Public Class Additional_SoundROM_Update
         r2 = New BinaryReader(fs2)
 
         'すべてのバイトを一つひとつ読み込んで比較する
-        Dim flag As Boolean = False
+        Dim flag As Boolean = True
         Dim b1 As Integer
         Do
             b1 = fs1.ReadByte()
             Dim b2 As Integer = fs2.ReadByte()
-            If b1 = b2 Then
-                flag = True
+            If b1 <> b2 Then
+                flag = False
                 Exit Do
             End If
         Loop While b1 <> -1
@@ -357,6 +359,7 @@ Public Class Additional_SoundROM_Update
                 ' ファイルをクローズする
                 file.Close()
                 System.IO.File.Delete(tempplaylistpath & "\playlist.txt")
+                System.IO.File.Move(tempplaylistpath & ".\tempplaylist2.txt", tempplaylistpath & "\playlist.txt")
                 System.IO.File.Copy(AdditionalUpdateFolder_Path & "playlist.txt", CustomUpdateFolder_Path & ".\playlist.txt", True)
 
             End If

@@ -347,25 +347,25 @@ Partial Public Class SoundROMUpdateTool
         End If
     End Sub
 
-    Private Sub UpdateAddROM0_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateAddROM0_Click(sender As Object, e As EventArgs) Handles Button8.Click
         GoTo_UpdateROM(0)
     End Sub
-    Private Sub UpdateAddROM1_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateAddROM1_Click(sender As Object, e As EventArgs) Handles Button9.Click
         GoTo_UpdateROM(1)
     End Sub
-    Private Sub UpdateAddROM2_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateAddROM2_Click(sender As Object, e As EventArgs) Handles Button10.Click
         GoTo_UpdateROM(2)
     End Sub
-    Private Sub UpdateAddROM3_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateAddROM3_Click(sender As Object, e As EventArgs) Handles Button11.Click
         GoTo_UpdateROM(3)
     End Sub
-    Private Sub UpdateAddROM4_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateAddROM4_Click(sender As Object, e As EventArgs) Handles Button12.Click
         GoTo_UpdateROM(4)
     End Sub
-    Private Sub UpdateAddROM5_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateAddROM5_Click(sender As Object, e As EventArgs) Handles Button13.Click
         GoTo_UpdateROM(5)
     End Sub
-    Private Sub UpdateAddROM6_Click(sender As Object, e As EventArgs)
+    Private Sub UpdateAddROM6_Click(sender As Object, e As EventArgs) Handles Button14.Click
         GoTo_UpdateROM(6)
     End Sub
 
@@ -388,9 +388,6 @@ Partial Public Class SoundROMUpdateTool
         Dim getSelected_soundROM As String = ""
         set_last_soundROM = ArrComboBox_path(demo_number).Text
 
-        ' Opening this writer empties tempfile at once.
-        Dim tw = New System.IO.StreamWriter(tempfile, False, Encoding.GetEncoding("shift_jis"))
-
         Dim content() As String = File.ReadAllLines(configfile, Encoding.GetEncoding("shift_jis"))
         For Each line In content
             If line.IndexOf("Demo" & demo_number) >= 0 Then
@@ -402,6 +399,7 @@ Partial Public Class SoundROMUpdateTool
         ' is not assigned and keeps its earlier value.
         If set_last_soundROM = getSelected_soundROM Then
             Additional_SoundROM_Update.ExistSoundROM_Path = set_last_soundROM
+            Additional_SoundROM_Update.Show()
         Else
             MessageBox.Show("Please save before writing, canceled to write", "Error", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If

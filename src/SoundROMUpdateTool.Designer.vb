@@ -2888,106 +2888,106 @@ Partial Class SoundROMUpdateTool
         'Button8
         '
         Me.Button8.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button8.Enabled = False
         Me.Button8.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
         Me.Button8.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
         Me.Button8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button8.ForeColor = System.Drawing.SystemColors.ControlLight
+        Me.Button8.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button8.Location = New System.Drawing.Point(608, 111)
         Me.Button8.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button8.Name = "Button8"
         Me.Button8.Size = New System.Drawing.Size(199, 26)
         Me.Button8.TabIndex = 557
+        Me.Button8.Text = "Additional Update"
         Me.Button8.UseVisualStyleBackColor = False
         '
         'Button9
         '
         Me.Button9.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button9.Enabled = False
         Me.Button9.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
         Me.Button9.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
         Me.Button9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button9.ForeColor = System.Drawing.SystemColors.ControlLight
+        Me.Button9.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button9.Location = New System.Drawing.Point(608, 231)
         Me.Button9.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button9.Name = "Button9"
         Me.Button9.Size = New System.Drawing.Size(199, 26)
         Me.Button9.TabIndex = 558
+        Me.Button9.Text = "Additional Update"
         Me.Button9.UseVisualStyleBackColor = False
         '
         'Button10
         '
         Me.Button10.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button10.Enabled = False
         Me.Button10.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
         Me.Button10.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
         Me.Button10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button10.ForeColor = System.Drawing.SystemColors.ControlLight
+        Me.Button10.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button10.Location = New System.Drawing.Point(608, 351)
         Me.Button10.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button10.Name = "Button10"
         Me.Button10.Size = New System.Drawing.Size(199, 26)
         Me.Button10.TabIndex = 559
+        Me.Button10.Text = "Additional Update"
         Me.Button10.UseVisualStyleBackColor = False
         '
         'Button11
         '
         Me.Button11.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button11.Enabled = False
         Me.Button11.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
         Me.Button11.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
         Me.Button11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button11.ForeColor = System.Drawing.SystemColors.ControlLight
+        Me.Button11.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button11.Location = New System.Drawing.Point(608, 471)
         Me.Button11.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button11.Name = "Button11"
         Me.Button11.Size = New System.Drawing.Size(199, 26)
         Me.Button11.TabIndex = 560
+        Me.Button11.Text = "Additional Update"
         Me.Button11.UseVisualStyleBackColor = False
         '
         'Button12
         '
         Me.Button12.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button12.Enabled = False
         Me.Button12.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
         Me.Button12.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
         Me.Button12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button12.ForeColor = System.Drawing.SystemColors.ControlLight
+        Me.Button12.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button12.Location = New System.Drawing.Point(608, 591)
         Me.Button12.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button12.Name = "Button12"
         Me.Button12.Size = New System.Drawing.Size(199, 26)
         Me.Button12.TabIndex = 561
+        Me.Button12.Text = "Additional Update"
         Me.Button12.UseVisualStyleBackColor = False
         '
         'Button13
         '
         Me.Button13.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button13.Enabled = False
         Me.Button13.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
         Me.Button13.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
         Me.Button13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button13.ForeColor = System.Drawing.SystemColors.ControlLight
+        Me.Button13.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button13.Location = New System.Drawing.Point(608, 588)
         Me.Button13.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(199, 26)
         Me.Button13.TabIndex = 562
+        Me.Button13.Text = "Additional Update"
         Me.Button13.UseVisualStyleBackColor = False
         '
         'Button14
         '
         Me.Button14.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button14.Enabled = False
         Me.Button14.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
         Me.Button14.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
         Me.Button14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button14.ForeColor = System.Drawing.SystemColors.ControlLight
+        Me.Button14.ForeColor = System.Drawing.SystemColors.ControlText
         Me.Button14.Location = New System.Drawing.Point(7, 492)
         Me.Button14.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(1347, 129)
         Me.Button14.TabIndex = 563
+        Me.Button14.Text = "Additional Update"
         Me.Button14.UseVisualStyleBackColor = False
         '
         'SoundROMUpdateTool
@@ -3025,7 +3025,6 @@ Partial Class SoundROMUpdateTool
         Me.Controls.Add(Me.Button3_WriteROM)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Button3_SearchPath)
-        Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.BacktoDefault)
         Me.Controls.Add(Me.Cancel_path)
         Me.Controls.Add(Me.Button6_WriteROM)
@@ -3038,6 +3037,7 @@ Partial Class SoundROMUpdateTool
         Me.Controls.Add(Me.Button10)
         Me.Controls.Add(Me.Button9)
         Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Combobox5_SelectPitch)
         Me.Controls.Add(Me.Combobox5_SelectSpeed)
         Me.Controls.Add(Me.Label81)

@@ -52,9 +52,9 @@ Public MustInherit Class ProgramFolder
         End Get
     End Property
 
-    ''' <summary>Clicks a button of the main window by its name, as the user does (some are Protected).</summary>
-    Protected Sub Click(name As String)
-        DirectCast(Main.Controls.Find(name, True).Single(), Button).PerformClick()
+    ''' <summary>Clicks a button of the main window, or of the form given, by its name, as the user does (some are Protected).</summary>
+    Protected Sub Click(name As String, Optional form As Form = Nothing)
+        DirectCast(If(form, Main).Controls.Find(name, True).Single(), Button).PerformClick()
     End Sub
 
     Private Sub Answer(sender As Object, e As EventArgs)
@@ -85,14 +85,20 @@ Public MustInherit Class ProgramFolder
 
     ''' <summary>
     ''' A sound ROM of the given length whose trailer (the last 32 bytes) holds phrases, sentences,
-    ''' font sets, the stored size and the build time where the program reads them.
+    ''' font sets, the stored size and the build time where the program reads them. The phrase
+    ''' count is also read as the offset of the phrase table, and the font-set field as the offset
+    ''' of the Int32 that gives the length of the existing part (here 40 bytes from the end).
     ''' </summary>
-    Protected Function WriteRom(name As String, length As Integer, phrases As Integer, sentences As Integer, Optional stamp As Integer = 1700000000) As String
+    Protected Function WriteRom(name As String, length As Integer, phrases As Integer, sentences As Integer, Optional stamp As Integer = 1700000000,
+                                Optional head As Byte() = Nothing, Optional existingPart As Integer = 0) As String
         Dim data(length - 1) As Byte
         For i = 0 To length - 33
             data(i) = CByte(i Mod 251)
         Next
+        If head IsNot Nothing Then head.CopyTo(data, 0)
+        BitConverter.GetBytes(existingPart).CopyTo(data, length - 40)
         BitConverter.GetBytes(phrases).CopyTo(data, length - 32)
+        BitConverter.GetBytes(length - 40).CopyTo(data, length - 16)
         BitConverter.GetBytes(sentences).CopyTo(data, length - 24)
         BitConverter.GetBytes(length).CopyTo(data, length - 8)
         BitConverter.GetBytes(stamp).CopyTo(data, length - 4)
