@@ -23,7 +23,7 @@ Public Class BoardTests
     Private Function WrittenAndRead(slot As Integer, length As Integer) As ReadOut
         Click("Button" & slot & "_WriteROM")
         Assert.True(WaitFor(Function() File.Exists("board.log") AndAlso File.ReadAllLines("board.log").Length = 1))
-        DirectCast(Main.Controls.Find("ReadOut" & slot, True).Single(), Button).PerformClick()
+        Click("ReadOut" & slot)
         Dim dialog = SoundROM_Uodate_Tool_rev001.My.MyProject.Forms.ReadOut
         dialog.ReadExe.PerformClick()
         Assert.True(WaitFor(Function() File.ReadAllLines("board.log").Length = 2 AndAlso New FileInfo("ReadOut/SoundROM" & slot & ".bin").Length = length))

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Each test runs in a fresh temporary folder laid out like the built program's (tools/,
 ''' tools_init/, ReadOut/), which becomes the current directory. The program's forms are reached
