@@ -10,10 +10,7 @@ Public Class BoardTests
     Private Function SavedCustomAndPreset() As String
         Dim rom = RomWithPlaylist()
         WritePreset1()
-        Main.Show()
-        Replies.Enqueue(rom)
-        Main.Button0_SearchPath.PerformClick()
-        Main.Button0_SavePath.PerformClick()
+        SearchedAndSaved(rom)
         Main.ComboBox1_path.SelectedIndex = 0
         Main.Button1_SavePath.PerformClick()
         Return rom

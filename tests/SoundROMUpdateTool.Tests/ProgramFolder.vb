@@ -100,9 +100,10 @@ Public MustInherit Class ProgramFolder
         BitConverter.GetBytes(sentences).CopyTo(data, length - 24)
         BitConverter.GetBytes(length).CopyTo(data, length - 8)
         BitConverter.GetBytes(stamp).CopyTo(data, length - 4)
-        Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Folder, name)))
-        File.WriteAllBytes(Path.Combine(Folder, name), data)
-        Return Path.Combine(Folder, name)
+        Dim rom = Path.Combine(Folder, name)
+        Directory.CreateDirectory(Path.GetDirectoryName(rom))
+        File.WriteAllBytes(rom, data)
+        Return rom
     End Function
 
     Protected Shared ReadOnly Playlist As String() = {"DIPSW_LANG,0", "ROM_ADRS,0x00000000", "PLAY_LIST_CH0,1/3/12/", "PLAY_LIST_CH1,2/",
@@ -114,6 +115,14 @@ Public MustInherit Class ProgramFolder
         WriteFile("roms/robin/PlayList/song.txt", Playlist)
         Return WriteRom("roms/robin/ROMImage/song.bin", 5000, 4, 3)
     End Function
+
+    ''' <summary>Opens the main window, then Search picks the ROM for slot 0 and Save stores it.</summary>
+    Protected Sub SearchedAndSaved(rom As String)
+        Main.Show()
+        Replies.Enqueue(rom)
+        Main.Button0_SearchPath.PerformClick()
+        Main.Button0_SavePath.PerformClick()
+    End Sub
 
     Protected Function Lines(name As String) As String()
         Return File.ReadAllLines(Path.Combine(Folder, name))

@@ -20,10 +20,7 @@ Public Class UpdateTests
         OldRom = WriteRom("old/ROMImage/old.bin", 2000, 4, 1, head:=head)
         WriteFile("new/PlayList/new.txt", Playlist)
         NewRom = WriteRom("new/ROMImage/new.bin", 3000, 100, 2, head:=head, existingPart:=1800)
-        Main.Show()
-        Replies.Enqueue(OldRom)
-        Main.Button0_SearchPath.PerformClick()
-        Main.Button0_SavePath.PerformClick()
+        SearchedAndSaved(OldRom)
     End Sub
 
     Private Function Bytes(name As String) As Byte()
