@@ -389,7 +389,7 @@ Partial Public Class SoundROMUpdateTool
                 ArrComboBox_Vol_CH1(i).Text = "-----"
                 ArrComboBox_Speed(i).Text = "-----"
                 ArrComboBox_Pitch(i).Text = "-----"
-            ElseIf (File.Exists(PresetDemoFolder(i) & "\" & PresetSoundRomName(i) & ".txt")) Then
+            ElseIf (ArrComboBox_path(i).Text = PresetSoundRomName(i)) Then
                 ' Every .txt under the preset folder is read, including subfolders, so a later
                 ' file overwrites values from an earlier one. PLAY_LIST lines are not read in this
                 ' branch, so the playlist boxes keep their designer text.

@@ -26,6 +26,18 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub A_slot_with_a_preset_folder_and_a_saved_custom_rom_shows_its_own_playlist_values()
+        WritePreset1()
+        Dim rom = WriteRom("roms/ROMImage/hello.bin", 5000, 4, 3)
+        WriteFile("tools/Custom/Demo1/playlist.txt", "PLAY_LIST_CH0,1/2/3/", "VOLUME_CH0,0x7B/0x74/0x6C", "SPEED,100/90/110", "PITCH,100/95/105")
+        WriteConfig("-----", rom, "-----", "-----", "-----", "-----", "-----")
+
+        Main.Show()
+
+        Assert.Equal({rom, "1/2/3/", "- 2.0db", "100/90/110"}, {Main.ComboBox1_path.Text, Main.TextBox1_playlist_CH0.Text, Main.Combobox1_SelectVol_CH0.Text, Main.Combobox1_SelectSpeed.Text})
+    End Sub
+
+    <Fact>
     Public Sub A_preset_whose_bin_and_txt_names_differ_shows_its_error_and_the_window_still_opens()
         WriteRom("tools/Preset/PreDemo2/one.bin", 100, 1, 1)
         WriteFile("tools/Preset/PreDemo2/other.txt", "SPEED,100/95/105")
