@@ -11,8 +11,7 @@ Public Class StartTests
         Dim rom = WriteRom("roms/ROMImage/song.bin", 5000, 4, 3, 1600000000)
         WriteFile("tools/Custom/Demo0/playlist.txt", "DIPSW_LANG,0", "ROM_ADRS,0x00000000", "PLAY_LIST_CH0,1/2/3/", "PLAY_LIST_CH1,4/5/",
                   "VOLUME_CH0,0x7D/0x76/0x6E", "VOLUME_CH1,0x43/0x3B/0x33", "SPEED,100/90/110", "PITCH,100/95/105")
-        WriteRom("tools/Preset/PreDemo1/pre1.bin", 1234, 7, 6)
-        WriteFile("tools/Preset/PreDemo1/pre1.txt", "DIPSW_LANG,1", "ROM_ADRS,0x00100000", "VOLUME_CH0,0x7F/0x78/0x70", "VOLUME_CH1,0x00/0x00/0x00", "SPEED,100/75/125", "PITCH,0/0/0")
+        WritePreset1()
         WriteConfig(rom, "pre1", "-----", "-----", "-----", "-----", "-----")
 
         Main.Show()
