@@ -1,8 +1,9 @@
 ''' <summary>
-''' Each test runs in a fresh temporary folder laid out like the built program's (tools/,
-''' tools_init/, ReadOut/), which becomes the current directory. The program's forms are reached
-''' through their default instances, as the program reaches them, and the message boxes and file
-''' dialogs it shows are answered from the queue of replies.
+''' Each test runs in a fresh temporary folder laid out like the built program's at its start
+''' (tools/ and tools_init/ from tools_init/, an empty ReadOut/), which becomes the current
+''' directory. The program's forms are reached through their default instances, as the program
+''' reaches them, and the message boxes and file dialogs it shows are answered from the queue of
+''' replies.
 ''' </summary>
 Public MustInherit Class ProgramFolder
     Implements IDisposable
@@ -18,12 +19,14 @@ Public MustInherit Class ProgramFolder
 
     Protected Sub New()
         Dim built = BuildFolder("ProgramFolder")
-        For Each name In {"tools", "tools_init", "ReadOut"}
-            FileIO.FileSystem.CopyDirectory(Path.Combine(built, name), Path.Combine(Folder, name))
+        ' The starting content, which a hand run in the build folder does not change.
+        For Each name In {"tools", "tools_init"}
+            FileIO.FileSystem.CopyDirectory(Path.Combine(built, "tools_init"), Path.Combine(Folder, name))
         Next
+        Directory.CreateDirectory(Path.Combine(Folder, "ReadOut"))
         ' The board's stand-ins go into tools/, as the README's start command puts them.
         For Each stub In Directory.GetFiles(BuildFolder("Stubs"))
-            File.Copy(stub, Path.Combine(Folder, "tools", Path.GetFileName(stub)))
+            File.Copy(stub, Path.Combine(Folder, "tools", Path.GetFileName(stub)), True)
         Next
         Environment.CurrentDirectory = Folder
         AddHandler Answerer.Tick, AddressOf Answer
