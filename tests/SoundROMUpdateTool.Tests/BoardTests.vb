@@ -2,10 +2,6 @@
 Public Class BoardTests
     Inherits ProgramFolder
 
-    Private Function Board() As Byte()
-        Return File.ReadAllBytes(Path.Combine(Folder, "board_flash.bin"))
-    End Function
-
     ''' <summary>Slot 0 searched and saved with a custom ROM, slot 1 chosen and saved with its preset.</summary>
     Private Function SavedCustomAndPreset() As String
         Dim rom = RomWithPlaylist()
@@ -35,7 +31,7 @@ Public Class BoardTests
 
         Assert.True(WaitFor(Function() File.Exists("board.log")))
         Assert.Equal(Lines("tools/Custom/Demo0/playlist.txt").Concat(Lines("tools/Preset/PreDemo1/pre1.txt")), Lines("tools/finalplaylist/PlayList_C31D50.txt"))
-        Assert.Equal(File.ReadAllBytes("tools/Preset/PreDemo1/pre1.bin"), Board().Skip(&H100000))
+        Assert.Equal(File.ReadAllBytes("tools/Preset/PreDemo1/pre1.bin"), Bytes("board_flash.bin").Skip(&H100000))
         Assert.Empty(Said)
     End Sub
 

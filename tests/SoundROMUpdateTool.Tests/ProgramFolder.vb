@@ -131,6 +131,10 @@ Public MustInherit Class ProgramFolder
         Return File.ReadAllLines(Path.Combine(Folder, name))
     End Function
 
+    Protected Function Bytes(name As String) As Byte()
+        Return File.ReadAllBytes(Path.Combine(Folder, name))
+    End Function
+
     ''' <summary>The preset pre1 in slot 1's preset folder.</summary>
     Protected Sub WritePreset1()
         WriteRom("tools/Preset/PreDemo1/pre1.bin", 1234, 7, 6)

@@ -23,10 +23,6 @@ Public Class UpdateTests
         SearchedAndSaved(OldRom)
     End Sub
 
-    Private Function Bytes(name As String) As Byte()
-        Return File.ReadAllBytes(Path.Combine(Folder, name))
-    End Function
-
     ''' <summary>The slot's update button, then a new ROM chosen with 256-byte sectors.</summary>
     Private Function Checked(rom As String) As Additional_SoundROM_Update
         Main.Button8.PerformClick()
