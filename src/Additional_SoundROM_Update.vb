@@ -74,9 +74,10 @@ Public Class Additional_SoundROM_Update
 
     Private Sub Button_search_path_new_Click_1(sender As Object, e As EventArgs) Handles Button_SearchNewPath.Click
 
-        ' If the dialog is cancelled, Text_NewPath keeps its previous text and that path is
-        ' examined again.
+        ' If the dialog is cancelled, Text_NewPath keeps its previous text: a path chosen before is
+        ' examined again, and with none chosen yet nothing is done.
         Browse_NewSoundrom(demo_number_add)
+        If Text_NewPath.Text.Trim() = "" Then Exit Sub
         Dim NewSoundROMInfo = SoundROMUpdateTool.Get_ROMinfo(Text_NewPath.Text)
         Dim TimeStampInfo = NewSoundROMInfo.Item1
         Dim SoundROMSizeInfo = NewSoundROMInfo.Item2
@@ -326,7 +327,7 @@ Public Class Additional_SoundROM_Update
                 ' The playlist is written in Shift_JIS.
                 file = New System.IO.StreamWriter(tempplaylistpath & ".\tempplaylist2.txt", False, System.Text.Encoding.GetEncoding("shift_jis"))
 
-                For Each line As String In System.IO.File.ReadAllLines(beforeplaylistpath)
+                For Each line As String In System.IO.File.ReadAllLines(beforeplaylistpath, System.Text.Encoding.GetEncoding("shift_jis"))
 
                     ' Lines are matched by substring and the first matching rule wins, so the
                     ' order of these tests decides which replacement a line gets.

@@ -9,10 +9,17 @@ Public Class ReadOut
 
         Dim sROMsize_reserve As Integer
         ' Commas are stripped first, so "1,048,576" becomes 1048576; blank or non-numeric text
-        ' throws here before any other check.
+        ' gets a warning and nothing is read.
+        If Not IsNumeric(Replace(SoundROMSize.Text, ",", "")) Then
+            MessageBox.Show("Invalid SoundROM Size: " + SoundROMSize.Text,
+                        "Warning",
+                        MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
+        End If
         sROMsize_reserve = CInt(Replace(SoundROMSize.Text, ",", ""))
         Dim argument As String
-        argument = String.Format("{0} {1} {2}", StorePath.Text, StartAddress.Text, sROMsize_reserve)
+        ' The store path is quoted, so a path with a space stays one argument.
+        argument = String.Format("""{0}"" {1} {2}", StorePath.Text, StartAddress.Text, sROMsize_reserve)
 
         ' Rejects characters that the batch file's command line would treat as operators or
         ' quotes; StartAddress is passed without quoting.

@@ -392,7 +392,7 @@ Partial Public Class SoundROMUpdateTool
             ElseIf (ArrComboBox_path(i).Text = PresetSoundRomName(i)) Then
                 ' Every .txt under the preset folder is read, including subfolders, so a later
                 ' file overwrites values from an earlier one. PLAY_LIST lines are not read in this
-                ' branch, so the playlist boxes keep their designer text.
+                ' branch: the playlist boxes keep the preset name that choosing it put there.
                 Dim files_txt As String() = Directory.GetFiles(PresetDemoFolder(i), "*.txt", SearchOption.AllDirectories)
                 For Each file_txt As String In files_txt
                     Dim lines As String() = File.ReadAllLines(file_txt)

@@ -54,7 +54,7 @@ Partial Public Class SoundROMUpdateTool
                 ' line has been written.
                 Dim sw1 As New StreamWriter(CustomFolderPath(demo_number) & "\playlist1.txt", False, Encoding.GetEncoding("shift_jis"))
 
-                Dim stArray As String() = File.ReadAllLines(playlist_path)
+                Dim stArray As String() = File.ReadAllLines(playlist_path, Encoding.GetEncoding("shift_jis"))
 
                 For Each stArrayin As String In stArray
                     If (stArrayin.IndexOf("PLAY_LIST_CH0") >= 0) Then
@@ -299,8 +299,9 @@ Partial Public Class SoundROMUpdateTool
     Public Sub Write_SoundROMPath(demo_number As String)
 
         ' Rewrites the config through tempfile. Every line containing this slot's ProjectName
-        ' becomes the description followed by the combo path, and all other lines are copied. If
-        ' no line matches, the path is not stored.
+        ' becomes the description followed by the combo path, and all other lines but blank ones
+        ' are copied, so the one blank line written at the end does not pile up. If no line
+        ' matches, the path is not stored.
         Dim sw As New StreamWriter(tempfile, False, Encoding.GetEncoding("shift_jis"))
         Dim star As String() = File.ReadAllLines(configfile, Encoding.GetEncoding("shift_jis"))
         Dim stArray As String
@@ -308,7 +309,7 @@ Partial Public Class SoundROMUpdateTool
         For Each stArray In star
             If (stArray.IndexOf(ProjectName(CInt(demo_number))) >= 0) Then
                 sw.WriteLine(Project_Description(CInt(demo_number)) + ArrComboBox_path(CInt(demo_number)).Text)
-            Else
+            ElseIf stArray <> "" Then
                 sw.WriteLine(stArray)
             End If
         Next

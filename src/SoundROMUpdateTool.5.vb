@@ -51,7 +51,7 @@ Partial Public Class SoundROMUpdateTool
                 If File.Exists(CustomFolderPath(demo_number) & "\playlist.txt") Then
                     If File.Exists(CustomFolderPath(demo_number) & "\playlist.txt") Then
                         Dim sw = New System.IO.StreamWriter(CustomFolderPath(demo_number) & "\playlist1.txt", False, Encoding.GetEncoding("shift_jis"))
-                        Dim content() As String = File.ReadAllLines(CustomFolderPath(demo_number) & "\playlist.txt")
+                        Dim content() As String = File.ReadAllLines(CustomFolderPath(demo_number) & "\playlist.txt", Encoding.GetEncoding("shift_jis"))
                         For Each line In content
                             If line.IndexOf("DIPSW_LANG,") >= 0 Then
                                 sw.WriteLine((playlist_DIPSW(demo_number)))
@@ -232,7 +232,7 @@ Partial Public Class SoundROMUpdateTool
                     If PresetSoundRomName(i) = ArrComboBox_path(i).Text Then
                         If File.Exists(PresetDemoFolder(i) & "\" & PresetSoundRomName(i) & ".txt") Then
                             Dim sw = New System.IO.StreamWriter(finalplaylist, True, Encoding.GetEncoding("shift_jis"))
-                            For Each line In File.ReadAllLines(PresetDemoFolder(i) & "\" & PresetSoundRomName(i) & ".txt")
+                            For Each line In File.ReadAllLines(PresetDemoFolder(i) & "\" & PresetSoundRomName(i) & ".txt", Encoding.GetEncoding("shift_jis"))
                                 sw.WriteLine(line)
                             Next
                             sw.Close()
@@ -240,7 +240,7 @@ Partial Public Class SoundROMUpdateTool
                     Else
                         If File.Exists(CustomFolderPath(i) & "\playlist.txt") Then
                             Dim sw = New System.IO.StreamWriter(finalplaylist, True, Encoding.GetEncoding("shift_jis"))
-                            For Each line In File.ReadAllLines(CustomFolderPath(i) & "\playlist.txt")
+                            For Each line In File.ReadAllLines(CustomFolderPath(i) & "\playlist.txt", Encoding.GetEncoding("shift_jis"))
                                 sw.WriteLine(line)
                             Next
                             sw.Close()

@@ -225,8 +225,8 @@ Public Class parameter
 
 
     ''' <summary>
-    ''' Numeric text from 0 to 254 is returned unchanged, e.g. "20" gives "20". Other numbers, such
-    ''' as "300" or "2.5", fall back to "1". The comparison with i is numeric, not textual.
+    ''' Text of a whole number from 0 to 254 is returned unchanged, e.g. "20" gives "20". Anything
+    ''' else, such as "300", "2.5" or "", falls back to "1". The comparison with i is textual.
     ''' </summary>
     Function repeat_description2value(ByVal repeat_description_in As String) As String
 
@@ -237,7 +237,7 @@ Public Class parameter
         Else
 
             For i As Integer = 0 To 254
-                If repeat_description_in = i Then
+                If repeat_description_in = CStr(i) Then
                     repeat_value_out = repeat_description_in
                 End If
             Next
@@ -256,8 +256,8 @@ Public Class parameter
         Else
 
             For i As Integer = 0 To 254
-                If repeat_value_in = i Then
-                    repeat_description_out = repeat_value_in
+                If repeat_value_in = CStr(i) Or repeat_value_in = "0x" & i.ToString("X2") Then
+                    repeat_description_out = CStr(i)
                 End If
             Next
         End If
@@ -305,7 +305,7 @@ Public Class parameter
             ' then replaces playlist.txt.
             Dim writer As New System.IO.StreamWriter(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist1.txt", False, Encoding.GetEncoding("shift_jis"))
 
-            Dim file_data As String() = System.IO.File.ReadAllLines(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt")
+            Dim file_data As String() = System.IO.File.ReadAllLines(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt", Encoding.GetEncoding("shift_jis"))
             For Each LineData As String In file_data
 
                 '1. Write for Stop mode

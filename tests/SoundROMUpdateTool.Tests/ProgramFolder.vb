@@ -11,7 +11,7 @@ Public MustInherit Class ProgramFolder
     Protected ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), "soundrom-" & Guid.NewGuid().ToString("N"))
     ''' <summary>The text of every message box shown, in order.</summary>
     Protected ReadOnly Said As New List(Of String)
-    ''' <summary>A button caption for a message box ("OK" when empty), a file path for a file dialog.</summary>
+    ''' <summary>A button caption for a message box ("OK" when empty), a file path (or "Cancel") for a file dialog.</summary>
     Protected ReadOnly Replies As New Queue(Of String)
     Private ReadOnly StartFolder As String = Environment.CurrentDirectory
     Private ReadOnly Answerer As New Timer With {.Interval = 50}
@@ -68,8 +68,9 @@ Public MustInherit Class ProgramFolder
                     AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = caption).PerformClick()
                 Case "DialogForm"
                     Answered.Add(dialog)
-                    AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = Replies.Dequeue()
-                    AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = "Open").PerformClick()
+                    Dim reply = Replies.Dequeue()
+                    AllControls(dialog).OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = reply
+                    AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = If(reply = "Cancel", reply, "Open")).PerformClick()
             End Select
         Next
     End Sub
@@ -78,10 +79,10 @@ Public MustInherit Class ProgramFolder
         Return parent.Controls.Cast(Of Control)().SelectMany(Function(c) {c}.Concat(AllControls(c)))
     End Function
 
-    ''' <summary>Writes a text file, making its folder.</summary>
+    ''' <summary>Writes a text file in Shift-JIS, as the program writes its files, making its folder.</summary>
     Protected Sub WriteFile(name As String, ParamArray lines As String())
         Directory.CreateDirectory(Path.GetDirectoryName(Path.Combine(Folder, name)))
-        File.WriteAllLines(Path.Combine(Folder, name), lines)
+        File.WriteAllLines(Path.Combine(Folder, name), lines, Text.Encoding.GetEncoding("shift_jis"))
     End Sub
 
     ''' <summary>
@@ -111,7 +112,7 @@ Public MustInherit Class ProgramFolder
 
     Protected Shared ReadOnly Playlist As String() = {"DIPSW_LANG,0", "ROM_ADRS,0x00000000", "PLAY_LIST_CH0,1/3/12/", "PLAY_LIST_CH1,2/",
         "VOLUME_CH0,0x7D/0x76/0x6E", "VOLUME_CH1,0x7F/0x78/0x70", "SPEED,100/90/110", "PITCH,100/95/105",
-        "STOP_TYPE_CH0,0", "STOP_TYPE_CH1,1", "PAUSE_TYPE_CH0,1", "PAUSE_TYPE_CH1,0", "MUTE_TYPE_CH0,0", "MUTE_TYPE_CH1,1", "REPEAT_CH0,3", "REPEAT_CH1,0xFF"}
+        "STOP_TYPE_CH0,0", "STOP_TYPE_CH1,1", "PAUSE_TYPE_CH0,1", "PAUSE_TYPE_CH1,0", "MUTE_TYPE_CH0,0", "MUTE_TYPE_CH1,1", "REPEAT_CH0,3", "REPEAT_CH1,0xFF", "; デモ音声"}
 
     ''' <summary>A ROM kept under a folder whose name holds "bin", with its playlist beside it.</summary>
     Protected Function RomWithPlaylist() As String
@@ -128,7 +129,7 @@ Public MustInherit Class ProgramFolder
     End Sub
 
     Protected Function Lines(name As String) As String()
-        Return File.ReadAllLines(Path.Combine(Folder, name))
+        Return File.ReadAllLines(Path.Combine(Folder, name), Text.Encoding.GetEncoding("shift_jis"))
     End Function
 
     Protected Function Bytes(name As String) As Byte()
@@ -138,7 +139,7 @@ Public MustInherit Class ProgramFolder
     ''' <summary>The preset pre1 in slot 1's preset folder.</summary>
     Protected Sub WritePreset1()
         WriteRom("tools/Preset/PreDemo1/pre1.bin", 1234, 7, 6)
-        WriteFile("tools/Preset/PreDemo1/pre1.txt", "DIPSW_LANG,0", "ROM_ADRS,0x00000000", "VOLUME_CH0,0x7F/0x78/0x70", "VOLUME_CH1,0x00/0x00/0x00", "SPEED,100/75/125", "PITCH,0/0/0")
+        WriteFile("tools/Preset/PreDemo1/pre1.txt", "DIPSW_LANG,0", "ROM_ADRS,0x00000000", "VOLUME_CH0,0x7F/0x78/0x70", "VOLUME_CH1,0x00/0x00/0x00", "SPEED,100/75/125", "PITCH,0/0/0", "; プリセット")
     End Sub
 
     ''' <summary>The time stamp as the main window shows it.</summary>

@@ -71,8 +71,8 @@ Public Class SlotTests
 
         Assert.Equal("Demo3: Address=0x00300000=" & rom, Lines("tools/config.ini")(3))
         Assert.Equal("Demo2: Address=0x00200000=-----", Lines("tools/config.ini")(2))
-        Assert.Equal({"DIPSW_LANG,3", "ROM_ADRS,0x00300000", "PLAY_LIST_CH0,1/3/12/", "PLAY_LIST_CH1,7/8/", "VOLUME_CH0,0x79/0x72/0x6A", "VOLUME_CH1,0x7F/0x78/0x70", "SPEED,100/85/115", "PITCH,100/95/105"},
-                     Lines("tools/Custom/Demo3/playlist.txt").Take(8))
+        Assert.Equal({"DIPSW_LANG,3", "ROM_ADRS,0x00300000", "PLAY_LIST_CH0,1/3/12/", "PLAY_LIST_CH1,7/8/", "VOLUME_CH0,0x79/0x72/0x6A", "VOLUME_CH1,0x7F/0x78/0x70", "SPEED,100/85/115", "PITCH,100/95/105"}.Concat(Playlist.Skip(8)),
+                     Lines("tools/Custom/Demo3/playlist.txt"))
         Assert.Equal({"TimeStamp," & Shown(1700000000), "SoundROMSize,5,000", "Sentences,3", "Phrases,4"}, Lines("tools/Custom/Demo3/SoundROM_Info.txt"))
     End Sub
 
@@ -85,7 +85,7 @@ Public Class SlotTests
         Main.Button1_SavePath.PerformClick()
 
         Assert.Equal("Demo1: Address=0x00100000=pre1", Lines("tools/config.ini")(1))
-        Assert.Equal({"DIPSW_LANG,1", "ROM_ADRS,0x00100000", "VOLUME_CH0,0x7F/0x78/0x70", "VOLUME_CH1,0x01/0x00/0x00", "SPEED,100/75/125", "PITCH,0/0/0"}, Lines("tools/Preset/PreDemo1/pre1.txt"))
+        Assert.Equal({"DIPSW_LANG,1", "ROM_ADRS,0x00100000", "VOLUME_CH0,0x7F/0x78/0x70", "VOLUME_CH1,0x01/0x00/0x00", "SPEED,100/75/125", "PITCH,0/0/0", "; プリセット"}, Lines("tools/Preset/PreDemo1/pre1.txt"))
         Assert.False(File.Exists("tools/Custom/Demo1/SoundROM_Info.txt"))
     End Sub
 
@@ -140,6 +140,21 @@ Public Class SlotTests
 
         Assert.Equal(Playlist.Select(Function(l) If(l = "STOP_TYPE_CH0,0", "STOP_TYPE_CH0,1", If(l = "REPEAT_CH1,0xFF", "REPEAT_CH1,20", l))), Lines("tools/Custom/Demo0/playlist.txt"))
         Assert.True(dialog.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub Setting_shows_a_repeat_in_hex_as_its_number_and_saves_a_blank_repeat_as_1()
+        SavedCustomSlot()
+        WriteFile("tools/Custom/Demo0/playlist.txt", "REPEAT_CH0,0xFE", "REPEAT_CH1,7")
+        Main.Button0_Setting.PerformClick()
+        Dim dialog = SoundROM_Uodate_Tool_rev001.My.MyProject.Forms.parameter
+        Assert.Equal({"254", "7"}, {dialog.Combobox_SelectRepeat_CH0.Text, dialog.Combobox_SelectRepeat_CH1.Text})
+
+        dialog.Combobox_SelectRepeat_CH1.Text = ""
+        dialog.Button_SaveSetting.PerformClick()
+
+        Assert.Equal({"REPEAT_CH0,254", "REPEAT_CH1,1"}, Lines("tools/Custom/Demo0/playlist.txt"))
+        dialog.Close()
     End Sub
 
     <Fact>

@@ -67,8 +67,22 @@ Public Class UpdateTests
         Assert.Equal(order, dialog.Text_UpdatePlaylist_CH0.Text)
         Assert.Equal("Demo0: Address=0x00000000=" & NewRom, Lines("tools/config.ini")(0))
         Assert.Equal({"DIPSW_LANG,0", "ROM_ADRS,0x00000000", "PLAY_LIST_CH0," & order, "PLAY_LIST_CH1,2/"}, Lines("tools/Custom/Demo0/playlist.txt").Take(4))
+        Assert.Equal(Playlist.Last(), Lines("tools/Custom/Demo0/playlist.txt").Last())
         Assert.True(WaitFor(Function() File.Exists("board.log")))
         Assert.EndsWith("Update AdditionalEOV.bin at 0x700", File.ReadAllText("board.log").Trim())
+        Assert.Empty(Said)
+    End Sub
+
+    <Fact>
+    Public Sub Cancelling_the_choice_of_a_new_rom_before_any_is_chosen_leaves_the_dialog_as_it_was()
+        Main.Button8.PerformClick()
+        Dim dialog = SoundROM_Uodate_Tool_rev001.My.MyProject.Forms.Additional_SoundROM_Update
+        Replies.Enqueue("Cancel")
+
+        dialog.Button_SearchNewPath.PerformClick()
+
+        Assert.Equal({"", ""}, {dialog.Text_NewPath.Text.Trim(), dialog.Text_NewSize.Text.Trim()})
+        Assert.True(dialog.Visible)
         Assert.Empty(Said)
     End Sub
 
