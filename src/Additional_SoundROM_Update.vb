@@ -72,7 +72,7 @@ Public Class Additional_SoundROM_Update
 
     End Sub
 
-    Private Sub Button_search_path_new_Click_1(sender As Object, e As EventArgs) Handles Button_SearchNewPath.Click
+    Private Sub Button_SearchNewPath_Click(sender As Object, e As EventArgs) Handles Button_SearchNewPath.Click
 
         ' If the dialog is cancelled, Text_NewPath keeps its previous text: a path chosen before is
         ' examined again, and with none chosen yet nothing is done.
@@ -421,11 +421,11 @@ Public Class Additional_SoundROM_Update
         SoundROMUpdateTool.PlaylistMode = 1
         set_playlist.Show()
         SoundROMUpdateTool.PlaylistMode = 0
-        set_playlist.ComboBox_set_playlist_ch_SelectedIndexChanged()
+        set_playlist.Load_Demo_Playlist()
 
     End Sub
 
-    Private Sub SaveUpdate_Click_1(sender As Object, e As EventArgs) Handles Button_SaveUpdate.Click
+    Private Sub Button_SaveUpdate_Click(sender As Object, e As EventArgs) Handles Button_SaveUpdate.Click
 
 
     End Sub

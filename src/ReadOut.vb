@@ -2,10 +2,7 @@ Imports System.IO
 
 Public Class ReadOut
 
-    ''' <summary>
-    ''' Despite its name, this handler runs on ReadExe clicks, not Button2.
-    ''' </summary>
-    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles ReadExe.Click
+    Private Sub ReadExe_Click(sender As Object, e As EventArgs) Handles ReadExe.Click
 
         Dim sROMsize_reserve As Integer
         ' Commas are stripped first, so "1,048,576" becomes 1048576; blank or non-numeric text

@@ -5,7 +5,7 @@ Imports System.Text
 Partial Public Class SoundROMUpdateTool
     Inherits Form
 
-    Private Sub TextBox_path_demo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub SoundROMUpdateTool_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         ' Every per-slot array lists its controls in slot order 0 to 6, and all later loops index
         ' them by the same slot number.

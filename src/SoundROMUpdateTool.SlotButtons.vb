@@ -308,8 +308,7 @@ Partial Public Class SoundROMUpdateTool
             set_Demo_playlist = ProjectName(demo_number)
             set_playlist.Playlist_Demo.Text = set_Demo_playlist
             set_playlist.Show()
-            ' Invoked directly so the channel view is set up without waiting for a user selection.
-            set_playlist.ComboBox_set_playlist_ch_SelectedIndexChanged()
+            set_playlist.Load_Demo_Playlist()
         End If
     End Sub
 
@@ -411,7 +410,7 @@ Partial Public Class SoundROMUpdateTool
         Me.Close()
     End Sub
 
-    Private Sub BacktoDefault_Click_1(sender As Object, e As EventArgs) Handles BacktoDefault.Click
+    Private Sub BacktoDefault_Click(sender As Object, e As EventArgs) Handles BacktoDefault.Click
 
         Dim result As DialogResult =
         MessageBox.Show("Back to default seeting, OK to delete existing setting?", "Check",

@@ -28,7 +28,7 @@ Public Class parameter
     ''' Fills the lists first, then sets each box's Text from the file. Unknown values then show as
     ''' plain text or blank instead of selecting an item.
     ''' </summary>
-    Private Sub volume_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub parameter_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         '1. Setting for Stop Mode
         Dim item0_StopMode As String = "Immediately"
@@ -297,7 +297,7 @@ Public Class parameter
 
     End Function
 
-    Private Sub Save_Vol_Click(sender As Object, e As EventArgs) Handles Button_SaveSetting.Click
+    Private Sub Button_SaveSetting_Click(sender As Object, e As EventArgs) Handles Button_SaveSetting.Click
 
         If System.IO.File.Exists(SoundROMUpdateTool.CustomFolderPath(demo_number_para) & "\playlist.txt") = True Then
 

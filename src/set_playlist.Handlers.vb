@@ -62,7 +62,7 @@ Partial Public Class set_playlist
 
     End Sub
 
-    Private Sub Button0_playlist_CH0_set_Click_1(sender As Object, e As EventArgs) Handles Button_SetPlaylist_CH0.Click
+    Private Sub Button_SetPlaylist_CH0_Click(sender As Object, e As EventArgs) Handles Button_SetPlaylist_CH0.Click
         '選択変更を"/"で区切った文字列にする
 
         'setボタンチェックの変更,メインフォームのtextboxにも渡す
@@ -87,7 +87,7 @@ Partial Public Class set_playlist
 
     End Sub
 
-    Private Sub Button0_playlist_CH1_set_Click_1(sender As Object, e As EventArgs) Handles Button_SetPlaylist_CH1.Click
+    Private Sub Button_SetPlaylist_CH1_Click(sender As Object, e As EventArgs) Handles Button_SetPlaylist_CH1.Click
         '選択変更を"/"で区切った文字列にする
 
         'setボタンチェックの変更,メインフォームのtextboxにも渡す
@@ -117,7 +117,7 @@ Partial Public Class set_playlist
     ''' This loads the current demo's saved lists back into the check boxes and highlights that
     ''' demo's text boxes on the main window.
     ''' </summary>
-    Public Sub ComboBox_set_playlist_ch_SelectedIndexChanged()
+    Public Sub Load_Demo_Playlist()
 
         Dim strSelected_CH0, strSelected_CH1 As String
 
