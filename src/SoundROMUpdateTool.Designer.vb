@@ -32,7 +32,7 @@ Partial Class SoundROMUpdateTool
         Me.TextBox2_playlist_CH1 = New System.Windows.Forms.TextBox()
         Me.TextBox2_playlist_CH0 = New System.Windows.Forms.TextBox()
         Me.TextBox0_playlist_CH1 = New System.Windows.Forms.TextBox()
-        Me.TextBox0_Playlist_CH0 = New System.Windows.Forms.TextBox()
+        Me.TextBox0_playlist_CH0 = New System.Windows.Forms.TextBox()
         Me.TextBox1_playlist_CH1 = New System.Windows.Forms.TextBox()
         Me.TextBox1_playlist_CH0 = New System.Windows.Forms.TextBox()
         Me.Label9 = New System.Windows.Forms.Label()
@@ -225,17 +225,17 @@ Partial Class SoundROMUpdateTool
         Me.Combobox5_SelectSpeed = New System.Windows.Forms.ComboBox()
         Me.Label81 = New System.Windows.Forms.Label()
         Me.Label82 = New System.Windows.Forms.Label()
-        Me.Combobox6_SelectPitch_CH0 = New System.Windows.Forms.ComboBox()
-        Me.Combobox6_SelectSpeed_CH0 = New System.Windows.Forms.ComboBox()
+        Me.Combobox6_SelectPitch = New System.Windows.Forms.ComboBox()
+        Me.Combobox6_SelectSpeed = New System.Windows.Forms.ComboBox()
         Me.Label83 = New System.Windows.Forms.Label()
         Me.Label84 = New System.Windows.Forms.Label()
-        Me.Button8 = New System.Windows.Forms.Button()
-        Me.Button9 = New System.Windows.Forms.Button()
-        Me.Button10 = New System.Windows.Forms.Button()
-        Me.Button11 = New System.Windows.Forms.Button()
-        Me.Button12 = New System.Windows.Forms.Button()
-        Me.Button13 = New System.Windows.Forms.Button()
-        Me.Button14 = New System.Windows.Forms.Button()
+        Me.Button0_UpdateAddROM = New System.Windows.Forms.Button()
+        Me.Button1_UpdateAddROM = New System.Windows.Forms.Button()
+        Me.Button2_UpdateAddROM = New System.Windows.Forms.Button()
+        Me.Button3_UpdateAddROM = New System.Windows.Forms.Button()
+        Me.Button4_UpdateAddROM = New System.Windows.Forms.Button()
+        Me.Button5_UpdateAddROM = New System.Windows.Forms.Button()
+        Me.Button6_UpdateAddROM = New System.Windows.Forms.Button()
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -525,17 +525,17 @@ Partial Class SoundROMUpdateTool
         Me.TextBox0_playlist_CH1.Text = "       "
         Me.ToolTip1.SetToolTip(Me.TextBox0_playlist_CH1, "(CH1) Preinstall Demo plays in this order by pushing SW5 button")
         '
-        'TextBox0_Playlist_CH0
+        'TextBox0_playlist_CH0
         '
-        Me.TextBox0_Playlist_CH0.BackColor = System.Drawing.Color.LightCyan
-        Me.TextBox0_Playlist_CH0.Font = New System.Drawing.Font("Meiryo UI", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.TextBox0_Playlist_CH0.Location = New System.Drawing.Point(220, 78)
-        Me.TextBox0_Playlist_CH0.Margin = New System.Windows.Forms.Padding(0)
-        Me.TextBox0_Playlist_CH0.Name = "TextBox0_Playlist_CH0"
-        Me.TextBox0_Playlist_CH0.Size = New System.Drawing.Size(380, 24)
-        Me.TextBox0_Playlist_CH0.TabIndex = 304
-        Me.TextBox0_Playlist_CH0.Text = "       "
-        Me.ToolTip1.SetToolTip(Me.TextBox0_Playlist_CH0, "(CH0) Preinstall Demo plays in this order by pushing SW4 button")
+        Me.TextBox0_playlist_CH0.BackColor = System.Drawing.Color.LightCyan
+        Me.TextBox0_playlist_CH0.Font = New System.Drawing.Font("Meiryo UI", 8.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.TextBox0_playlist_CH0.Location = New System.Drawing.Point(220, 78)
+        Me.TextBox0_playlist_CH0.Margin = New System.Windows.Forms.Padding(0)
+        Me.TextBox0_playlist_CH0.Name = "TextBox0_playlist_CH0"
+        Me.TextBox0_playlist_CH0.Size = New System.Drawing.Size(380, 24)
+        Me.TextBox0_playlist_CH0.TabIndex = 304
+        Me.TextBox0_playlist_CH0.Text = "       "
+        Me.ToolTip1.SetToolTip(Me.TextBox0_playlist_CH0, "(CH0) Preinstall Demo plays in this order by pushing SW4 button")
         '
         'TextBox1_playlist_CH1
         '
@@ -2837,29 +2837,29 @@ Partial Class SoundROMUpdateTool
         Me.Label82.TabIndex = 551
         Me.Label82.Text = "Pitch"
         '
-        'Combobox6_SelectPitch_CH0
+        'Combobox6_SelectPitch
         '
-        Me.Combobox6_SelectPitch_CH0.BackColor = System.Drawing.Color.LightCyan
-        Me.Combobox6_SelectPitch_CH0.DropDownWidth = 90
-        Me.Combobox6_SelectPitch_CH0.Font = New System.Drawing.Font("Arial", 8.0!)
-        Me.Combobox6_SelectPitch_CH0.FormattingEnabled = True
-        Me.Combobox6_SelectPitch_CH0.Location = New System.Drawing.Point(700, 592)
-        Me.Combobox6_SelectPitch_CH0.Margin = New System.Windows.Forms.Padding(0)
-        Me.Combobox6_SelectPitch_CH0.Name = "Combobox6_SelectPitch_CH0"
-        Me.Combobox6_SelectPitch_CH0.Size = New System.Drawing.Size(85, 24)
-        Me.Combobox6_SelectPitch_CH0.TabIndex = 553
+        Me.Combobox6_SelectPitch.BackColor = System.Drawing.Color.LightCyan
+        Me.Combobox6_SelectPitch.DropDownWidth = 90
+        Me.Combobox6_SelectPitch.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Combobox6_SelectPitch.FormattingEnabled = True
+        Me.Combobox6_SelectPitch.Location = New System.Drawing.Point(700, 592)
+        Me.Combobox6_SelectPitch.Margin = New System.Windows.Forms.Padding(0)
+        Me.Combobox6_SelectPitch.Name = "Combobox6_SelectPitch"
+        Me.Combobox6_SelectPitch.Size = New System.Drawing.Size(85, 24)
+        Me.Combobox6_SelectPitch.TabIndex = 553
         '
-        'Combobox6_SelectSpeed_CH0
+        'Combobox6_SelectSpeed
         '
-        Me.Combobox6_SelectSpeed_CH0.BackColor = System.Drawing.Color.LightCyan
-        Me.Combobox6_SelectSpeed_CH0.DropDownWidth = 90
-        Me.Combobox6_SelectSpeed_CH0.Font = New System.Drawing.Font("Arial", 8.0!)
-        Me.Combobox6_SelectSpeed_CH0.FormattingEnabled = True
-        Me.Combobox6_SelectSpeed_CH0.Location = New System.Drawing.Point(700, 564)
-        Me.Combobox6_SelectSpeed_CH0.Margin = New System.Windows.Forms.Padding(0)
-        Me.Combobox6_SelectSpeed_CH0.Name = "Combobox6_SelectSpeed_CH0"
-        Me.Combobox6_SelectSpeed_CH0.Size = New System.Drawing.Size(85, 24)
-        Me.Combobox6_SelectSpeed_CH0.TabIndex = 554
+        Me.Combobox6_SelectSpeed.BackColor = System.Drawing.Color.LightCyan
+        Me.Combobox6_SelectSpeed.DropDownWidth = 90
+        Me.Combobox6_SelectSpeed.Font = New System.Drawing.Font("Arial", 8.0!)
+        Me.Combobox6_SelectSpeed.FormattingEnabled = True
+        Me.Combobox6_SelectSpeed.Location = New System.Drawing.Point(700, 564)
+        Me.Combobox6_SelectSpeed.Margin = New System.Windows.Forms.Padding(0)
+        Me.Combobox6_SelectSpeed.Name = "Combobox6_SelectSpeed"
+        Me.Combobox6_SelectSpeed.Size = New System.Drawing.Size(85, 24)
+        Me.Combobox6_SelectSpeed.TabIndex = 554
         '
         'Label83
         '
@@ -2885,110 +2885,110 @@ Partial Class SoundROMUpdateTool
         Me.Label84.TabIndex = 555
         Me.Label84.Text = "Pitch"
         '
-        'Button8
+        'Button0_UpdateAddROM
         '
-        Me.Button8.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button8.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
-        Me.Button8.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
-        Me.Button8.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button8.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button8.Location = New System.Drawing.Point(608, 111)
-        Me.Button8.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Button8.Name = "Button8"
-        Me.Button8.Size = New System.Drawing.Size(199, 26)
-        Me.Button8.TabIndex = 557
-        Me.Button8.Text = "Additional Update"
-        Me.Button8.UseVisualStyleBackColor = False
+        Me.Button0_UpdateAddROM.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button0_UpdateAddROM.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
+        Me.Button0_UpdateAddROM.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
+        Me.Button0_UpdateAddROM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button0_UpdateAddROM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button0_UpdateAddROM.Location = New System.Drawing.Point(608, 111)
+        Me.Button0_UpdateAddROM.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button0_UpdateAddROM.Name = "Button0_UpdateAddROM"
+        Me.Button0_UpdateAddROM.Size = New System.Drawing.Size(199, 26)
+        Me.Button0_UpdateAddROM.TabIndex = 557
+        Me.Button0_UpdateAddROM.Text = "Additional Update"
+        Me.Button0_UpdateAddROM.UseVisualStyleBackColor = False
         '
-        'Button9
+        'Button1_UpdateAddROM
         '
-        Me.Button9.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button9.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
-        Me.Button9.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
-        Me.Button9.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button9.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button9.Location = New System.Drawing.Point(608, 231)
-        Me.Button9.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Button9.Name = "Button9"
-        Me.Button9.Size = New System.Drawing.Size(199, 26)
-        Me.Button9.TabIndex = 558
-        Me.Button9.Text = "Additional Update"
-        Me.Button9.UseVisualStyleBackColor = False
+        Me.Button1_UpdateAddROM.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button1_UpdateAddROM.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
+        Me.Button1_UpdateAddROM.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
+        Me.Button1_UpdateAddROM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1_UpdateAddROM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button1_UpdateAddROM.Location = New System.Drawing.Point(608, 231)
+        Me.Button1_UpdateAddROM.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button1_UpdateAddROM.Name = "Button1_UpdateAddROM"
+        Me.Button1_UpdateAddROM.Size = New System.Drawing.Size(199, 26)
+        Me.Button1_UpdateAddROM.TabIndex = 558
+        Me.Button1_UpdateAddROM.Text = "Additional Update"
+        Me.Button1_UpdateAddROM.UseVisualStyleBackColor = False
         '
-        'Button10
+        'Button2_UpdateAddROM
         '
-        Me.Button10.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button10.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
-        Me.Button10.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
-        Me.Button10.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button10.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button10.Location = New System.Drawing.Point(608, 351)
-        Me.Button10.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Button10.Name = "Button10"
-        Me.Button10.Size = New System.Drawing.Size(199, 26)
-        Me.Button10.TabIndex = 559
-        Me.Button10.Text = "Additional Update"
-        Me.Button10.UseVisualStyleBackColor = False
+        Me.Button2_UpdateAddROM.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button2_UpdateAddROM.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
+        Me.Button2_UpdateAddROM.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
+        Me.Button2_UpdateAddROM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button2_UpdateAddROM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button2_UpdateAddROM.Location = New System.Drawing.Point(608, 351)
+        Me.Button2_UpdateAddROM.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button2_UpdateAddROM.Name = "Button2_UpdateAddROM"
+        Me.Button2_UpdateAddROM.Size = New System.Drawing.Size(199, 26)
+        Me.Button2_UpdateAddROM.TabIndex = 559
+        Me.Button2_UpdateAddROM.Text = "Additional Update"
+        Me.Button2_UpdateAddROM.UseVisualStyleBackColor = False
         '
-        'Button11
+        'Button3_UpdateAddROM
         '
-        Me.Button11.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button11.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
-        Me.Button11.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
-        Me.Button11.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button11.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button11.Location = New System.Drawing.Point(608, 471)
-        Me.Button11.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Button11.Name = "Button11"
-        Me.Button11.Size = New System.Drawing.Size(199, 26)
-        Me.Button11.TabIndex = 560
-        Me.Button11.Text = "Additional Update"
-        Me.Button11.UseVisualStyleBackColor = False
+        Me.Button3_UpdateAddROM.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button3_UpdateAddROM.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
+        Me.Button3_UpdateAddROM.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
+        Me.Button3_UpdateAddROM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button3_UpdateAddROM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button3_UpdateAddROM.Location = New System.Drawing.Point(608, 471)
+        Me.Button3_UpdateAddROM.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button3_UpdateAddROM.Name = "Button3_UpdateAddROM"
+        Me.Button3_UpdateAddROM.Size = New System.Drawing.Size(199, 26)
+        Me.Button3_UpdateAddROM.TabIndex = 560
+        Me.Button3_UpdateAddROM.Text = "Additional Update"
+        Me.Button3_UpdateAddROM.UseVisualStyleBackColor = False
         '
-        'Button12
+        'Button4_UpdateAddROM
         '
-        Me.Button12.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button12.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
-        Me.Button12.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
-        Me.Button12.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button12.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button12.Location = New System.Drawing.Point(608, 591)
-        Me.Button12.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Button12.Name = "Button12"
-        Me.Button12.Size = New System.Drawing.Size(199, 26)
-        Me.Button12.TabIndex = 561
-        Me.Button12.Text = "Additional Update"
-        Me.Button12.UseVisualStyleBackColor = False
+        Me.Button4_UpdateAddROM.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button4_UpdateAddROM.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
+        Me.Button4_UpdateAddROM.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
+        Me.Button4_UpdateAddROM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button4_UpdateAddROM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button4_UpdateAddROM.Location = New System.Drawing.Point(608, 591)
+        Me.Button4_UpdateAddROM.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button4_UpdateAddROM.Name = "Button4_UpdateAddROM"
+        Me.Button4_UpdateAddROM.Size = New System.Drawing.Size(199, 26)
+        Me.Button4_UpdateAddROM.TabIndex = 561
+        Me.Button4_UpdateAddROM.Text = "Additional Update"
+        Me.Button4_UpdateAddROM.UseVisualStyleBackColor = False
         '
-        'Button13
+        'Button5_UpdateAddROM
         '
-        Me.Button13.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button13.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
-        Me.Button13.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
-        Me.Button13.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button13.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button13.Location = New System.Drawing.Point(608, 588)
-        Me.Button13.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Button13.Name = "Button13"
-        Me.Button13.Size = New System.Drawing.Size(199, 26)
-        Me.Button13.TabIndex = 562
-        Me.Button13.Text = "Additional Update"
-        Me.Button13.UseVisualStyleBackColor = False
+        Me.Button5_UpdateAddROM.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button5_UpdateAddROM.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
+        Me.Button5_UpdateAddROM.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
+        Me.Button5_UpdateAddROM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button5_UpdateAddROM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button5_UpdateAddROM.Location = New System.Drawing.Point(608, 588)
+        Me.Button5_UpdateAddROM.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button5_UpdateAddROM.Name = "Button5_UpdateAddROM"
+        Me.Button5_UpdateAddROM.Size = New System.Drawing.Size(199, 26)
+        Me.Button5_UpdateAddROM.TabIndex = 562
+        Me.Button5_UpdateAddROM.Text = "Additional Update"
+        Me.Button5_UpdateAddROM.UseVisualStyleBackColor = False
         '
-        'Button14
+        'Button6_UpdateAddROM
         '
-        Me.Button14.BackColor = System.Drawing.SystemColors.ControlLight
-        Me.Button14.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
-        Me.Button14.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
-        Me.Button14.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.Button14.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Button14.Location = New System.Drawing.Point(7, 492)
-        Me.Button14.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
-        Me.Button14.Name = "Button14"
-        Me.Button14.Size = New System.Drawing.Size(1347, 129)
-        Me.Button14.TabIndex = 563
-        Me.Button14.Text = "Additional Update"
-        Me.Button14.UseVisualStyleBackColor = False
+        Me.Button6_UpdateAddROM.BackColor = System.Drawing.SystemColors.ControlLight
+        Me.Button6_UpdateAddROM.FlatAppearance.MouseDownBackColor = System.Drawing.Color.LightGray
+        Me.Button6_UpdateAddROM.FlatAppearance.MouseOverBackColor = System.Drawing.Color.LightGray
+        Me.Button6_UpdateAddROM.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button6_UpdateAddROM.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Button6_UpdateAddROM.Location = New System.Drawing.Point(7, 492)
+        Me.Button6_UpdateAddROM.Margin = New System.Windows.Forms.Padding(3, 2, 3, 2)
+        Me.Button6_UpdateAddROM.Name = "Button6_UpdateAddROM"
+        Me.Button6_UpdateAddROM.Size = New System.Drawing.Size(1347, 129)
+        Me.Button6_UpdateAddROM.TabIndex = 563
+        Me.Button6_UpdateAddROM.Text = "Additional Update"
+        Me.Button6_UpdateAddROM.UseVisualStyleBackColor = False
         '
         'SoundROMUpdateTool
         '
@@ -3030,13 +3030,13 @@ Partial Class SoundROMUpdateTool
         Me.Controls.Add(Me.Button6_WriteROM)
         Me.Controls.Add(Me.Label16)
         Me.Controls.Add(Me.Button7)
-        Me.Controls.Add(Me.Button14)
-        Me.Controls.Add(Me.Button13)
-        Me.Controls.Add(Me.Button12)
-        Me.Controls.Add(Me.Button11)
-        Me.Controls.Add(Me.Button10)
-        Me.Controls.Add(Me.Button9)
-        Me.Controls.Add(Me.Button8)
+        Me.Controls.Add(Me.Button6_UpdateAddROM)
+        Me.Controls.Add(Me.Button5_UpdateAddROM)
+        Me.Controls.Add(Me.Button4_UpdateAddROM)
+        Me.Controls.Add(Me.Button3_UpdateAddROM)
+        Me.Controls.Add(Me.Button2_UpdateAddROM)
+        Me.Controls.Add(Me.Button1_UpdateAddROM)
+        Me.Controls.Add(Me.Button0_UpdateAddROM)
         Me.Controls.Add(Me.Button4)
         Me.Controls.Add(Me.Combobox5_SelectPitch)
         Me.Controls.Add(Me.Combobox5_SelectSpeed)
@@ -3153,7 +3153,7 @@ Partial Class SoundROMUpdateTool
         Me.Controls.Add(Me.TextBox2_playlist_CH1)
         Me.Controls.Add(Me.TextBox2_playlist_CH0)
         Me.Controls.Add(Me.TextBox0_playlist_CH1)
-        Me.Controls.Add(Me.TextBox0_Playlist_CH0)
+        Me.Controls.Add(Me.TextBox0_playlist_CH0)
         Me.Controls.Add(Me.TextBox1_playlist_CH1)
         Me.Controls.Add(Me.TextBox1_playlist_CH0)
         Me.Controls.Add(Me.Label9)
@@ -3208,8 +3208,8 @@ Partial Class SoundROMUpdateTool
         Me.Controls.Add(Me.Label68)
         Me.Controls.Add(Me.Label69)
         Me.Controls.Add(Me.Label70)
-        Me.Controls.Add(Me.Combobox6_SelectPitch_CH0)
-        Me.Controls.Add(Me.Combobox6_SelectSpeed_CH0)
+        Me.Controls.Add(Me.Combobox6_SelectPitch)
+        Me.Controls.Add(Me.Combobox6_SelectSpeed)
         Me.Controls.Add(Me.Label83)
         Me.Controls.Add(Me.Label84)
         Me.Controls.Add(Me.Combobox6_SelectVol_CH0)

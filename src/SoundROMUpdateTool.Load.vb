@@ -10,7 +10,7 @@ Partial Public Class SoundROMUpdateTool
         ' Every per-slot array lists its controls in slot order 0 to 6, and all later loops index
         ' them by the same slot number.
         ArrComboBox_path = New ComboBox() {ComboBox0_path, ComboBox1_path, ComboBox2_path, ComboBox3_path, ComboBox4_path, ComboBox5_path, ComboBox6_path}
-        ArrTextBox_playlist_CH0 = New TextBox() {TextBox0_Playlist_CH0, TextBox1_playlist_CH0, TextBox2_playlist_CH0, TextBox3_playlist_CH0, TextBox4_playlist_CH0, TextBox5_playlist_CH0, TextBox6_playlist_CH0}
+        ArrTextBox_playlist_CH0 = New TextBox() {TextBox0_playlist_CH0, TextBox1_playlist_CH0, TextBox2_playlist_CH0, TextBox3_playlist_CH0, TextBox4_playlist_CH0, TextBox5_playlist_CH0, TextBox6_playlist_CH0}
         ArrTextBox_playlist_CH1 = New TextBox() {TextBox0_playlist_CH1, TextBox1_playlist_CH1, TextBox2_playlist_CH1, TextBox3_playlist_CH1, TextBox4_playlist_CH1, TextBox5_playlist_CH1, TextBox6_playlist_CH1}
         ArrTextBox_TimeStamp = New TextBox() {TextBox0_TimeStamp, TextBox1_TimeStamp, TextBox2_TimeStamp, TextBox3_TimeStamp, TextBox4_TimeStamp, TextBox5_TimeStamp, TextBox6_TimeStamp}
         ArrTextBox_SoundROMSize = New TextBox() {TextBox0_SoundROMSize, TextBox1_SoundROMSize, TextBox2_SoundROMSize, TextBox3_SoundROMSize, TextBox4_SoundROMSize, TextBox5_SoundROMSize, TextBox6_SoundROMSize}
@@ -22,10 +22,8 @@ Partial Public Class SoundROMUpdateTool
         ' This holds 14 boxes: slot i's CH0 box is at index i and its CH1 box at index i+7. The
         ' fill loop below walks all 14.
         ArrComboBox_Vol = New ComboBox() {Combobox0_SelectVol_CH0, Combobox1_SelectVol_CH0, Combobox2_SelectVol_CH0, Combobox3_SelectVol_CH0, Combobox4_SelectVol_CH0, Combobox5_SelectVol_CH0, Combobox6_SelectVol_CH0, Combobox0_SelectVol_CH1, Combobox1_SelectVol_CH1, Combobox2_SelectVol_CH1, Combobox3_SelectVol_CH1, Combobox4_SelectVol_CH1, Combobox5_SelectVol_CH1, Combobox6_SelectVol_CH1}
-        ' The position in the array ties a box to its slot, so the CH0-named speed box at index 6
-        ' is slot 6's box.
-        ArrComboBox_Speed = New ComboBox() {Combobox0_SelectSpeed, Combobox1_SelectSpeed, Combobox2_SelectSpeed, Combobox3_SelectSpeed, Combobox4_SelectSpeed, Combobox5_SelectSpeed, Combobox6_SelectSpeed_CH0}
-        ArrComboBox_Pitch = New ComboBox() {Combobox0_SelectPitch, Combobox1_SelectPitch, Combobox2_SelectPitch, Combobox3_SelectPitch, Combobox4_SelectPitch, Combobox5_SelectPitch, Combobox6_SelectPitch_CH0}
+        ArrComboBox_Speed = New ComboBox() {Combobox0_SelectSpeed, Combobox1_SelectSpeed, Combobox2_SelectSpeed, Combobox3_SelectSpeed, Combobox4_SelectSpeed, Combobox5_SelectSpeed, Combobox6_SelectSpeed}
+        ArrComboBox_Pitch = New ComboBox() {Combobox0_SelectPitch, Combobox1_SelectPitch, Combobox2_SelectPitch, Combobox3_SelectPitch, Combobox4_SelectPitch, Combobox5_SelectPitch, Combobox6_SelectPitch}
 
         Dim sjisEnc As Encoding
         sjisEnc = Encoding.GetEncoding("shift_jis")

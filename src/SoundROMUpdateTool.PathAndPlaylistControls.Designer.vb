@@ -24,7 +24,7 @@ Partial Class SoundROMUpdateTool
     Friend WithEvents TextBox2_playlist_CH1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox2_playlist_CH0 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox0_playlist_CH1 As System.Windows.Forms.TextBox
-    Friend WithEvents TextBox0_Playlist_CH0 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox0_playlist_CH0 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox1_playlist_CH1 As System.Windows.Forms.TextBox
     Friend WithEvents TextBox1_playlist_CH0 As System.Windows.Forms.TextBox
     Friend WithEvents Label9 As System.Windows.Forms.Label

@@ -346,25 +346,25 @@ Partial Public Class SoundROMUpdateTool
         End If
     End Sub
 
-    Private Sub UpdateAddROM0_Click(sender As Object, e As EventArgs) Handles Button8.Click
+    Private Sub UpdateAddROM0_Click(sender As Object, e As EventArgs) Handles Button0_UpdateAddROM.Click
         GoTo_UpdateROM(0)
     End Sub
-    Private Sub UpdateAddROM1_Click(sender As Object, e As EventArgs) Handles Button9.Click
+    Private Sub UpdateAddROM1_Click(sender As Object, e As EventArgs) Handles Button1_UpdateAddROM.Click
         GoTo_UpdateROM(1)
     End Sub
-    Private Sub UpdateAddROM2_Click(sender As Object, e As EventArgs) Handles Button10.Click
+    Private Sub UpdateAddROM2_Click(sender As Object, e As EventArgs) Handles Button2_UpdateAddROM.Click
         GoTo_UpdateROM(2)
     End Sub
-    Private Sub UpdateAddROM3_Click(sender As Object, e As EventArgs) Handles Button11.Click
+    Private Sub UpdateAddROM3_Click(sender As Object, e As EventArgs) Handles Button3_UpdateAddROM.Click
         GoTo_UpdateROM(3)
     End Sub
-    Private Sub UpdateAddROM4_Click(sender As Object, e As EventArgs) Handles Button12.Click
+    Private Sub UpdateAddROM4_Click(sender As Object, e As EventArgs) Handles Button4_UpdateAddROM.Click
         GoTo_UpdateROM(4)
     End Sub
-    Private Sub UpdateAddROM5_Click(sender As Object, e As EventArgs) Handles Button13.Click
+    Private Sub UpdateAddROM5_Click(sender As Object, e As EventArgs) Handles Button5_UpdateAddROM.Click
         GoTo_UpdateROM(5)
     End Sub
-    Private Sub UpdateAddROM6_Click(sender As Object, e As EventArgs) Handles Button14.Click
+    Private Sub UpdateAddROM6_Click(sender As Object, e As EventArgs) Handles Button6_UpdateAddROM.Click
         GoTo_UpdateROM(6)
     End Sub
 

@@ -81,23 +81,15 @@ Partial Public Class SoundROMUpdateTool
     Friend WithEvents Combobox5_SelectSpeed As System.Windows.Forms.ComboBox
     Friend WithEvents Label81 As System.Windows.Forms.Label
     Friend WithEvents Label82 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' Only preset 6 carries the _CH0 suffix on its pitch and speed boxes. Any code that builds
-    ''' these names from the preset number must handle it apart.
-    ''' </summary>
-    Friend WithEvents Combobox6_SelectPitch_CH0 As System.Windows.Forms.ComboBox
-    Friend WithEvents Combobox6_SelectSpeed_CH0 As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox6_SelectPitch As System.Windows.Forms.ComboBox
+    Friend WithEvents Combobox6_SelectSpeed As System.Windows.Forms.ComboBox
     Friend WithEvents Label83 As System.Windows.Forms.Label
     Friend WithEvents Label84 As System.Windows.Forms.Label
-    ''' <summary>
-    ''' A second run of seven buttons, numbered 8 to 14, so it is offset by eight from the preset
-    ''' numbers.
-    ''' </summary>
-    Friend WithEvents Button8 As System.Windows.Forms.Button
-    Friend WithEvents Button9 As System.Windows.Forms.Button
-    Friend WithEvents Button10 As System.Windows.Forms.Button
-    Friend WithEvents Button11 As System.Windows.Forms.Button
-    Friend WithEvents Button12 As System.Windows.Forms.Button
-    Friend WithEvents Button13 As System.Windows.Forms.Button
-    Friend WithEvents Button14 As System.Windows.Forms.Button
+    Friend WithEvents Button0_UpdateAddROM As System.Windows.Forms.Button
+    Friend WithEvents Button1_UpdateAddROM As System.Windows.Forms.Button
+    Friend WithEvents Button2_UpdateAddROM As System.Windows.Forms.Button
+    Friend WithEvents Button3_UpdateAddROM As System.Windows.Forms.Button
+    Friend WithEvents Button4_UpdateAddROM As System.Windows.Forms.Button
+    Friend WithEvents Button5_UpdateAddROM As System.Windows.Forms.Button
+    Friend WithEvents Button6_UpdateAddROM As System.Windows.Forms.Button
 End Class

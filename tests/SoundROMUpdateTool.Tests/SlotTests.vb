@@ -44,7 +44,7 @@ Public Class SlotTests
         WriteRom("tools/Preset/PreDemo0/pre0.bin", 1234, 7, 6)
         WriteFile("tools/Preset/PreDemo0/pre0.txt", "VOLUME_CH0,0x00/0x00/0x00", "VOLUME_CH1,0x7F/0x78/0x70", "SPEED,100/75/125", "PITCH,0/0/0")
         Dim rom = SavedCustomSlot()
-        Dim slot = Function() {Main.TextBox0_Playlist_CH0.Text, Main.Combobox0_SelectVol_CH0.Text, Main.Combobox0_SelectSpeed.Text, Main.TextBox0_SoundROMSize.Text, Main.TextBox0_Phrases.Text}
+        Dim slot = Function() {Main.TextBox0_playlist_CH0.Text, Main.Combobox0_SelectVol_CH0.Text, Main.Combobox0_SelectSpeed.Text, Main.TextBox0_SoundROMSize.Text, Main.TextBox0_Phrases.Text}
         Assert.Equal({"pre0", rom, "-----"}, Main.ComboBox0_path.Items.Cast(Of String)())
 
         Main.ComboBox0_path.SelectedIndex = 0
@@ -107,7 +107,7 @@ Public Class SlotTests
         Main.Button0_SavePath.PerformClick()
 
         Dim order = "12/" & String.Concat(Enumerable.Range(41, 10).Select(Function(i) i & "/"))
-        Assert.Equal({order, "2/"}, {Main.TextBox0_Playlist_CH0.Text, Main.TextBox0_playlist_CH1.Text})
+        Assert.Equal({order, "2/"}, {Main.TextBox0_playlist_CH0.Text, Main.TextBox0_playlist_CH1.Text})
         Assert.Contains("PLAY_LIST_CH0," & order, Lines("tools/Custom/Demo0/playlist.txt"))
     End Sub
 

@@ -18,7 +18,7 @@ Public Class StartTests
 
         Assert.Empty(Said)
         Assert.Equal({Shown(1600000000), "5,000", "3", "4"}, {Main.TextBox0_TimeStamp.Text, Main.TextBox0_SoundROMSize.Text, Main.TextBox0_Sentences.Text, Main.TextBox0_Phrases.Text})
-        Assert.Equal({"1/2/3/", "4/5/", "- 1.0db", "-30.0db", "100/90/110"}, {Main.TextBox0_Playlist_CH0.Text, Main.TextBox0_playlist_CH1.Text, Main.Combobox0_SelectVol_CH0.Text, Main.Combobox0_SelectVol_CH1.Text, Main.Combobox0_SelectSpeed.Text})
+        Assert.Equal({"1/2/3/", "4/5/", "- 1.0db", "-30.0db", "100/90/110"}, {Main.TextBox0_playlist_CH0.Text, Main.TextBox0_playlist_CH1.Text, Main.Combobox0_SelectVol_CH0.Text, Main.Combobox0_SelectVol_CH1.Text, Main.Combobox0_SelectSpeed.Text})
         Assert.Equal({"pre1", Shown(1700000000), "1,234", "6", "7"}, {Main.ComboBox1_path.Text, Main.TextBox1_TimeStamp.Text, Main.TextBox1_SoundROMSize.Text, Main.TextBox1_Sentences.Text, Main.TextBox1_Phrases.Text})
         Assert.Equal({"  0.0db:Max", "No Sound", "100/75/125"}, {Main.Combobox1_SelectVol_CH0.Text, Main.Combobox1_SelectVol_CH1.Text, Main.Combobox1_SelectSpeed.Text})
         Assert.Equal({"-----", "-----", ""}, {Main.ComboBox2_path.Text, Main.TextBox2_playlist_CH0.Text, Main.TextBox2_TimeStamp.Text})

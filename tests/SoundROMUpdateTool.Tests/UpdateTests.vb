@@ -25,7 +25,7 @@ Public Class UpdateTests
 
     ''' <summary>The slot's update button, then a new ROM chosen with 256-byte sectors.</summary>
     Private Function Checked(rom As String) As Additional_SoundROM_Update
-        Main.Button8.PerformClick()
+        Main.Button0_UpdateAddROM.PerformClick()
         Dim dialog = SoundROM_Uodate_Tool_rev001.My.MyProject.Forms.Additional_SoundROM_Update
         dialog.Combobox_Sector.SelectedIndex = 0
         Replies.Enqueue(rom)
@@ -36,7 +36,7 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub The_update_button_opens_the_dialog_and_a_new_rom_based_on_the_existing_one_checks_OK()
-        Main.Button8.PerformClick()
+        Main.Button0_UpdateAddROM.PerformClick()
         Dim dialog = SoundROM_Uodate_Tool_rev001.My.MyProject.Forms.Additional_SoundROM_Update
         Assert.True(dialog.Visible)
         Assert.Equal({"Demo0_Update", OldRom, "2,000", "1", "4"}, {dialog.SoundROM_Demo.Text, dialog.Text_ExistPath.Text, dialog.Text_ExistSize.Text, dialog.Text_ExistSentence.Text, dialog.Text_ExistPhrase.Text})
@@ -75,7 +75,7 @@ Public Class UpdateTests
 
     <Fact>
     Public Sub Cancelling_the_choice_of_a_new_rom_before_any_is_chosen_leaves_the_dialog_as_it_was()
-        Main.Button8.PerformClick()
+        Main.Button0_UpdateAddROM.PerformClick()
         Dim dialog = SoundROM_Uodate_Tool_rev001.My.MyProject.Forms.Additional_SoundROM_Update
         Replies.Enqueue("Cancel")
 
@@ -104,15 +104,15 @@ Public Class UpdateTests
     <Fact>
     Public Sub A_slot_whose_rom_or_playlist_is_missing_or_whose_selection_is_unsaved_gets_its_message()
         Main.ComboBox0_path.Text = NewRom
-        Main.Button8.PerformClick()
+        Main.Button0_UpdateAddROM.PerformClick()
         File.Delete(Path.Combine(Folder, "new/PlayList/new.txt"))
         Replies.Enqueue(NewRom)
         Main.Button1_SearchPath.PerformClick()
         Main.Button1_SavePath.PerformClick()
         Main.ComboBox2_path.Text = Path.Combine(Folder, "gone.bin")
 
-        Main.Button10.PerformClick()
-        Main.Button9.PerformClick()
+        Main.Button2_UpdateAddROM.PerformClick()
+        Main.Button1_UpdateAddROM.PerformClick()
 
         Assert.Equal({"Please save before writing, canceled to write", "No playlist", "No Demo2 SoundROM.Error Code:E5001", "No Demo1 Playlist.Error Code:E5002"},
                      Said.Select(Function(m) If(m.StartsWith("No playlist"), "No playlist", m)))
