@@ -56,7 +56,7 @@ Partial Class Additional_SoundROM_Update
         Me.Label14 = New System.Windows.Forms.Label()
         Me.SoundROM_Demo = New System.Windows.Forms.Label()
         Me.Button6 = New System.Windows.Forms.Button()
-        Me.Cancel_volume = New System.Windows.Forms.Button()
+        Me.Cancel_update = New System.Windows.Forms.Button()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Button7 = New System.Windows.Forms.Button()
         Me.EventLog1 = New System.Diagnostics.EventLog()
@@ -455,14 +455,14 @@ Partial Class Additional_SoundROM_Update
         Me.Button6.TabIndex = 453
         Me.Button6.UseVisualStyleBackColor = False
         '
-        'Cancel_volume
+        'Cancel_update
         '
-        Me.Cancel_volume.Location = New System.Drawing.Point(872, 741)
-        Me.Cancel_volume.Name = "Cancel_volume"
-        Me.Cancel_volume.Size = New System.Drawing.Size(139, 24)
-        Me.Cancel_volume.TabIndex = 454
-        Me.Cancel_volume.Text = "Close"
-        Me.Cancel_volume.UseVisualStyleBackColor = True
+        Me.Cancel_update.Location = New System.Drawing.Point(872, 741)
+        Me.Cancel_update.Name = "Cancel_update"
+        Me.Cancel_update.Size = New System.Drawing.Size(139, 24)
+        Me.Cancel_update.TabIndex = 454
+        Me.Cancel_update.Text = "Close"
+        Me.Cancel_update.UseVisualStyleBackColor = True
         '
         'Label17
         '
@@ -708,7 +708,7 @@ Partial Class Additional_SoundROM_Update
         Me.Controls.Add(Me.Label18)
         Me.Controls.Add(Me.Label19)
         Me.Controls.Add(Me.Button8)
-        Me.Controls.Add(Me.Cancel_volume)
+        Me.Controls.Add(Me.Cancel_update)
         Me.Controls.Add(Me.Label14)
         Me.Controls.Add(Me.Button_ExchangeNumber)
         Me.Controls.Add(Me.Button_SearchNewPath)
@@ -778,7 +778,7 @@ Partial Class Additional_SoundROM_Update
     Friend WithEvents Label14 As Label
     Friend WithEvents SoundROM_Demo As Label
     Friend WithEvents Button6 As Button
-    Friend WithEvents Cancel_volume As Button
+    Friend WithEvents Cancel_update As Button
     Friend WithEvents Label17 As Label
     Friend WithEvents Button7 As Button
     Friend WithEvents EventLog1 As EventLog

@@ -431,7 +431,7 @@ Public Class Additional_SoundROM_Update
     End Sub
 
 
-    Private Sub Cancel_volume_Click(sender As Object, e As EventArgs) Handles Cancel_volume.Click
+    Private Sub Cancel_update_Click(sender As Object, e As EventArgs) Handles Cancel_update.Click
         Me.Close()
 
     End Sub

@@ -25,7 +25,7 @@ Partial Class ReadOut
         Me.SoundROMSize = New System.Windows.Forms.TextBox()
         Me.Label17 = New System.Windows.Forms.Label()
         Me.Label1 = New System.Windows.Forms.Label()
-        Me.Cancel_playlist = New System.Windows.Forms.Button()
+        Me.Cancel_readout = New System.Windows.Forms.Button()
         Me.CompareExe = New System.Windows.Forms.Button()
         Me.Button11 = New System.Windows.Forms.Button()
         Me.OriginalPath = New System.Windows.Forms.TextBox()
@@ -78,15 +78,15 @@ Partial Class ReadOut
         Me.Label1.TabIndex = 431
         Me.Label1.Text = "Read out SoundROM on SPI-Flash"
         '
-        'Cancel_playlist
+        'Cancel_readout
         '
-        Me.Cancel_playlist.Font = New System.Drawing.Font("Meiryo UI", 10.0!)
-        Me.Cancel_playlist.Location = New System.Drawing.Point(504, 620)
-        Me.Cancel_playlist.Name = "Cancel_playlist"
-        Me.Cancel_playlist.Size = New System.Drawing.Size(139, 29)
-        Me.Cancel_playlist.TabIndex = 433
-        Me.Cancel_playlist.Text = "Close"
-        Me.Cancel_playlist.UseVisualStyleBackColor = True
+        Me.Cancel_readout.Font = New System.Drawing.Font("Meiryo UI", 10.0!)
+        Me.Cancel_readout.Location = New System.Drawing.Point(504, 620)
+        Me.Cancel_readout.Name = "Cancel_readout"
+        Me.Cancel_readout.Size = New System.Drawing.Size(139, 29)
+        Me.Cancel_readout.TabIndex = 433
+        Me.Cancel_readout.Text = "Close"
+        Me.Cancel_readout.UseVisualStyleBackColor = True
         '
         'CompareExe
         '
@@ -327,7 +327,7 @@ Partial Class ReadOut
         Me.Controls.Add(Me.Label2)
         Me.Controls.Add(Me.DemoNumber)
         Me.Controls.Add(Me.OriginalPath)
-        Me.Controls.Add(Me.Cancel_playlist)
+        Me.Controls.Add(Me.Cancel_readout)
         Me.Controls.Add(Me.CompareExe)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.SoundROMSize)
@@ -345,7 +345,7 @@ Partial Class ReadOut
     Friend WithEvents SoundROMSize As TextBox
     Friend WithEvents Label17 As Label
     Friend WithEvents Label1 As Label
-    Friend WithEvents Cancel_playlist As Button
+    Friend WithEvents Cancel_readout As Button
     Friend WithEvents CompareExe As Button
     Friend WithEvents Button11 As Button
     Friend WithEvents OriginalPath As TextBox

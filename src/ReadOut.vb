@@ -105,7 +105,7 @@ Public Class ReadOut
         Return True
     End Function
 
-    Private Sub Cancel_playlist_Click(sender As Object, e As EventArgs) Handles Cancel_playlist.Click
+    Private Sub Cancel_readout_Click(sender As Object, e As EventArgs) Handles Cancel_readout.Click
         Close()
     End Sub
 End Class

@@ -337,7 +337,7 @@ Partial Public Class SoundROMUpdateTool
     Public Sub GoTo_Setting(demo_number As String)
         ' Only units with a custom playlist.txt have editable settings; presets are refused.
         If File.Exists(CustomFolderPath(demo_number) & "\playlist.txt") Then
-            parameter.Vol_Demo.Text = ProjectName(demo_number)
+            parameter.Setting_Demo.Text = ProjectName(demo_number)
             parameter.demo_number_para = demo_number
 
             parameter.Show()

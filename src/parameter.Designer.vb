@@ -24,7 +24,7 @@ Partial Class parameter
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(parameter))
-        Me.Cancel_volume = New System.Windows.Forms.Button()
+        Me.Cancel_setting = New System.Windows.Forms.Button()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Button11 = New System.Windows.Forms.Button()
         Me.Combobox_SelectStopMode_CH1 = New System.Windows.Forms.ComboBox()
@@ -39,7 +39,7 @@ Partial Class parameter
         Me.Button2 = New System.Windows.Forms.Button()
         Me.Button_SaveSetting = New System.Windows.Forms.Button()
         Me.Label9 = New System.Windows.Forms.Label()
-        Me.Vol_Demo = New System.Windows.Forms.Label()
+        Me.Setting_Demo = New System.Windows.Forms.Label()
         Me.Combobox_SelectMuteMode_CH0 = New System.Windows.Forms.ComboBox()
         Me.Label10 = New System.Windows.Forms.Label()
         Me.Combobox_SelectMuteMode_CH1 = New System.Windows.Forms.ComboBox()
@@ -55,15 +55,15 @@ Partial Class parameter
         Me.Label3 = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         '
-        'Cancel_volume
+        'Cancel_setting
         '
-        Me.Cancel_volume.Location = New System.Drawing.Point(414, 512)
-        Me.Cancel_volume.Name = "Cancel_volume"
-        Me.Cancel_volume.Size = New System.Drawing.Size(139, 24)
-        Me.Cancel_volume.TabIndex = 423
-        Me.Cancel_volume.Text = "Close"
-        Me.ToolTip1.SetToolTip(Me.Cancel_volume, "Without Save, the change is ignored")
-        Me.Cancel_volume.UseVisualStyleBackColor = True
+        Me.Cancel_setting.Location = New System.Drawing.Point(414, 512)
+        Me.Cancel_setting.Name = "Cancel_setting"
+        Me.Cancel_setting.Size = New System.Drawing.Size(139, 24)
+        Me.Cancel_setting.TabIndex = 423
+        Me.Cancel_setting.Text = "Close"
+        Me.ToolTip1.SetToolTip(Me.Cancel_setting, "Without Save, the change is ignored")
+        Me.Cancel_setting.UseVisualStyleBackColor = True
         '
         'Label1
         '
@@ -219,13 +219,13 @@ Partial Class parameter
         Me.Label9.TabIndex = 445
         Me.Label9.Text = "Setting"
         '
-        'Vol_Demo
+        'Setting_Demo
         '
-        Me.Vol_Demo.Font = New System.Drawing.Font("Meiryo UI", 13.8!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.Vol_Demo.Location = New System.Drawing.Point(9, 20)
-        Me.Vol_Demo.Name = "Vol_Demo"
-        Me.Vol_Demo.Size = New System.Drawing.Size(112, 30)
-        Me.Vol_Demo.TabIndex = 444
+        Me.Setting_Demo.Font = New System.Drawing.Font("Meiryo UI", 13.8!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.Setting_Demo.Location = New System.Drawing.Point(9, 20)
+        Me.Setting_Demo.Name = "Setting_Demo"
+        Me.Setting_Demo.Size = New System.Drawing.Size(112, 30)
+        Me.Setting_Demo.TabIndex = 444
         '
         'Combobox_SelectMuteMode_CH0
         '
@@ -376,7 +376,7 @@ Partial Class parameter
         Me.Controls.Add(Me.Combobox_SelectMuteMode_CH0)
         Me.Controls.Add(Me.Label10)
         Me.Controls.Add(Me.Label9)
-        Me.Controls.Add(Me.Vol_Demo)
+        Me.Controls.Add(Me.Setting_Demo)
         Me.Controls.Add(Me.Button_SaveSetting)
         Me.Controls.Add(Me.Combobox_SelectPauseMode_CH0)
         Me.Controls.Add(Me.Label5)
@@ -388,7 +388,7 @@ Partial Class parameter
         Me.Controls.Add(Me.Label4)
         Me.Controls.Add(Me.Combobox_SelectStopMode_CH1)
         Me.Controls.Add(Me.Label2)
-        Me.Controls.Add(Me.Cancel_volume)
+        Me.Controls.Add(Me.Cancel_setting)
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.Button11)
         Me.Controls.Add(Me.Button1)
@@ -398,7 +398,7 @@ Partial Class parameter
         Me.PerformLayout()
 
     End Sub
-    Friend WithEvents Cancel_volume As System.Windows.Forms.Button
+    Friend WithEvents Cancel_setting As System.Windows.Forms.Button
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Button11 As System.Windows.Forms.Button
     Friend WithEvents Combobox_SelectStopMode_CH1 As System.Windows.Forms.ComboBox
@@ -413,7 +413,7 @@ Partial Class parameter
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button_SaveSetting As System.Windows.Forms.Button
     Friend WithEvents Label9 As System.Windows.Forms.Label
-    Friend WithEvents Vol_Demo As System.Windows.Forms.Label
+    Friend WithEvents Setting_Demo As System.Windows.Forms.Label
     Friend WithEvents Combobox_SelectMuteMode_CH0 As System.Windows.Forms.ComboBox
     Friend WithEvents Label10 As System.Windows.Forms.Label
     Friend WithEvents Combobox_SelectMuteMode_CH1 As System.Windows.Forms.ComboBox

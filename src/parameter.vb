@@ -357,7 +357,7 @@ Public Class parameter
     ''' <summary>
     ''' Closes without writing, so unsaved choices are dropped.
     ''' </summary>
-    Private Sub Cancel_volume_Click(sender As Object, e As EventArgs) Handles Cancel_volume.Click
+    Private Sub Cancel_setting_Click(sender As Object, e As EventArgs) Handles Cancel_setting.Click
         Me.Close()
     End Sub
 End Class

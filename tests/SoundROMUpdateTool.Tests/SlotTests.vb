@@ -136,7 +136,7 @@ Public Class SlotTests
         dialog.Combobox_SelectRepeat_CH1.SelectedIndex = 10
         dialog.Button_SaveSetting.PerformClick()
         dialog.Combobox_SelectMuteMode_CH0.SelectedIndex = 1
-        dialog.Cancel_volume.PerformClick()
+        dialog.Cancel_setting.PerformClick()
 
         Assert.Equal(Playlist.Select(Function(l) If(l = "STOP_TYPE_CH0,0", "STOP_TYPE_CH0,1", If(l = "REPEAT_CH1,0xFF", "REPEAT_CH1,20", l))), Lines("tools/Custom/Demo0/playlist.txt"))
         Assert.True(dialog.IsDisposed)
