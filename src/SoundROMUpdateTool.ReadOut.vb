@@ -1,26 +1,24 @@
 Partial Public Class SoundROMUpdateTool
     Inherits System.Windows.Forms.Form
 
-    Public Function Set_ReadOut(demo_number As String, SoundROM_size As String, SoundROM_path As String)
-        Dim A, B, C As String
-        A = ""
-        B = ""
-        C = ""
+    Public Sub Set_ReadOut(demo_number As String, SoundROM_size As String, SoundROM_path As String)
+        Dim set_last_soundROM, getSelected_soundROM As String
+        getSelected_soundROM = ""
 
-        A = ArrComboBox_path(demo_number).Text
+        set_last_soundROM = ArrComboBox_path(demo_number).Text
         Dim lines() As String = System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
         For Each line As String In lines
             If (line.IndexOf("Demo" & demo_number) >= 0) Then
                 ' The path is the text after a fixed 26-character prefix, and the last line
-                ' containing "DemoN" wins. If no line matches, C stays empty.
-                C = line.Substring(26)
+                ' containing "DemoN" wins. If no line matches, getSelected_soundROM stays empty.
+                getSelected_soundROM = line.Substring(26)
             End If
         Next
         ' A selection that differs from the saved configuration blocks the read-back, so the form
         ' never shows an unsaved path.
-        If (A <> C) Then
+        If (set_last_soundROM <> getSelected_soundROM) Then
             MessageBox.Show("Please save before read/compare.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-            Return Nothing
+            Exit Sub
         End If
 
         If (ArrComboBox_path(demo_number).Text = "") Then
@@ -31,7 +29,7 @@ Partial Public Class SoundROMUpdateTool
             ReadOut.DemoNumber.Text = ProjectName(demo_number)
             ReadOut.StartAddress.Text = Project_Address(demo_number)
             ReadOut.SoundROMSize.Text = SoundROM_size
-            ReadOut.OriginalPath.Text = If(A = PresetSoundRomName(demo_number), PresetSoundRomPath(demo_number), SoundROM_path)
+            ReadOut.OriginalPath.Text = If(set_last_soundROM = PresetSoundRomName(demo_number), PresetSoundRomPath(demo_number), SoundROM_path)
             ReadOut.StorePath.Text = ".\ReadOut\SoundROM" & demo_number & ".bin"
             ' Resets both result indicators so an earlier comparison's colours don't carry over.
             ReadOut.Size_check.BackColor = Color.White
@@ -39,9 +37,7 @@ Partial Public Class SoundROMUpdateTool
 
             ReadOut.Show()
         End If
-        ' Always returns Nothing, so callers learn nothing from the result.
-        Return Nothing
-    End Function
+    End Sub
 
 
 End Class

@@ -303,14 +303,14 @@ Partial Public Class SoundROMUpdateTool
         ' are copied, so the one blank line written at the end does not pile up. If no line
         ' matches, the path is not stored.
         Dim sw As New StreamWriter(tempfile, False, Encoding.GetEncoding("shift_jis"))
-        Dim star As String() = File.ReadAllLines(configfile, Encoding.GetEncoding("shift_jis"))
-        Dim stArray As String
+        Dim stArray As String() = File.ReadAllLines(configfile, Encoding.GetEncoding("shift_jis"))
+        Dim stArrayin As String
 
-        For Each stArray In star
-            If (stArray.IndexOf(ProjectName(CInt(demo_number))) >= 0) Then
+        For Each stArrayin In stArray
+            If (stArrayin.IndexOf(ProjectName(CInt(demo_number))) >= 0) Then
                 sw.WriteLine(Project_Description(CInt(demo_number)) + ArrComboBox_path(CInt(demo_number)).Text)
-            ElseIf stArray <> "" Then
-                sw.WriteLine(stArray)
+            ElseIf stArrayin <> "" Then
+                sw.WriteLine(stArrayin)
             End If
         Next
 

@@ -131,11 +131,11 @@ Partial Public Class SoundROMUpdateTool
     ''' Scans the first 30 table entries, and the last matching index wins. An unknown value falls
     ''' back to a fixed default. Both tables must hold at least 30 entries or the loop throws.
     ''' </summary>
-    Public Function Set_VOLUME_value2db(volume_description_in As String) As String
+    Public Function Set_VOLUME_value2db(volume_value_in As String) As String
         Dim volume_db_out As String = "- 0.5db"
         For i = 0 To 29
 
-            If (volume_description_in = volume_value(i)) Then
+            If (volume_value_in = volume_value(i)) Then
                 volume_db_out = volume_db(i)
             End If
 
@@ -145,40 +145,32 @@ Partial Public Class SoundROMUpdateTool
     ''' <summary>
     ''' Inverse of Set_VOLUME_value2db, with its own fixed default for an unknown text.
     ''' </summary>
-    Public Function Set_VOLUME_db2value(volume_value_in As String) As String
-        Dim volume_db_out As String = "0x7E/0x78/0x70"
+    Public Function Set_VOLUME_db2value(volume_db_in As String) As String
+        Dim volume_value_out As String = "0x7E/0x78/0x70"
         For i = 0 To 29
 
-            If (volume_value_in = volume_db(i)) Then
-                volume_db_out = volume_value(i)
+            If (volume_db_in = volume_db(i)) Then
+                volume_value_out = volume_value(i)
             End If
 
         Next
-        Return volume_db_out
+        Return volume_value_out
     End Function
     ''' <summary>
     ''' Speed and pitch are stored as shown, so this function and the three below return their input
     ''' unchanged.
     ''' </summary>
-    Public Function Set_SPEED_value2percent(speed_description_in As String) As String
-        Dim speed_percent_out As String = speed_description_in
-
-        Return speed_percent_out
+    Public Function Set_SPEED_value2percent(speed_value_in As String) As String
+        Return speed_value_in
     End Function
-    Public Function Set_SPEED_percent2value(speed_value_in As String) As String
-        Dim speed_percent_out As String = speed_value_in
-
-        Return speed_percent_out
+    Public Function Set_SPEED_percent2value(speed_percent_in As String) As String
+        Return speed_percent_in
     End Function
-    Public Function Set_PITCH_value2percent(pitch_description_in As String) As String
-        Dim pitch_percent_out As String = pitch_description_in
-
-        Return pitch_percent_out
+    Public Function Set_PITCH_value2percent(pitch_value_in As String) As String
+        Return pitch_value_in
     End Function
-    Public Function Set_PITCH_percent2value(pitch_value_in As String) As String
-        Dim pitch_percent_out As String = pitch_value_in
-
-        Return pitch_percent_out
+    Public Function Set_PITCH_percent2value(pitch_percent_in As String) As String
+        Return pitch_percent_in
     End Function
 
     Private Sub WriteROM0_Click(sender As Object, e As EventArgs) Handles Button0_WriteROM.Click
