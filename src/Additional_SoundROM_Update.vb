@@ -96,13 +96,10 @@ Public Class Additional_SoundROM_Update
 
     Public Sub ROM_Check_Exist(ByVal SoundROMPath As String)
 
-        Dim Text_ExistTimeStampValue As String = Text_ExistTimeStamp.Text
-        Dim Text_ExistSizeValue As String = Format(Val(Text_ExistSize.Text), "#,###")
         Dim Text_ExistSentenceValue As String = Text_ExistSentence.Text
         Dim Text_ExistPhraseValue As String = Text_ExistPhrase.Text
 
-        Dim SoundROM_Existpath As String = SoundROMPath
-        Dim buffer32 As Byte() = File.ReadAllBytes(SoundROM_Existpath)
+        Dim buffer32 As Byte() = File.ReadAllBytes(SoundROMPath)
         Dim Table_offset32 As Integer = BitConverter.ToInt32(buffer32, buffer32.Length - 32)
 
         ' The count is the text box string, converted implicitly, so text that is not a number
@@ -119,19 +116,14 @@ Public Class Additional_SoundROM_Update
             Data_EventLen_org_dec32(i) = BitConverter.ToInt32(buffer32, Data_EventAdrs_org_dec32(i) + 4)
         Next
 
-        Dim EOV_offset_exist_dec_hex = BitConverter.ToInt32(buffer32, buffer32.Length - 16)
-        Dim soundrom_exist = System.IO.File.ReadAllBytes(SoundROMPath)
         ' The used length ends where the last phrase ends. A last offset of 5,000 with length 200
         ' gives 5,200 bytes.
         Dim soundrom_exist_length As Integer = Data_EventOfs_org_dec32(Text_ExistPhraseValue - 1) + Data_EventLen_org_dec32(Text_ExistPhraseValue - 1)
         Dim soundrom_exist_part(soundrom_exist_length - 1) As Byte
 
-        Array.Copy(soundrom_exist, 0, soundrom_exist_part, 0, soundrom_exist_length)
+        Array.Copy(buffer32, 0, soundrom_exist_part, 0, soundrom_exist_length)
 
-        ' Me.Name holds the output path, so the form's Name property changes with every file
-        ' written.
-        Me.Name = (AdditionalUpdateFolder_Path + "ExistEOV.bin")
-        File.WriteAllBytes(Me.Name, soundrom_exist_part)
+        File.WriteAllBytes(AdditionalUpdateFolder_Path + "ExistEOV.bin", soundrom_exist_part)
 
         ' existsoundrom
         Dim EOV_offset_exist_dec_hex_exist = BitConverter.ToInt32(buffer32, buffer32.Length - 16)
@@ -150,22 +142,19 @@ Public Class Additional_SoundROM_Update
 
     Public Sub ROM_Check_New(ByVal SoundROMPath As String, ByVal ExistNew As String)
 
-        Dim Text_NewTimeStampValue As String = Text_NewTimeStamp.Text
         Dim Text_NewSizeValue As String = Format(Val(Text_NewSize.Text), "#,###")
         Dim Text_NewSentenceValue As String = Text_NewSentence.Text
-        Dim Text_NewPhraceValue As String = Text_NewPhrase.Text
+        Dim Text_NewPhraseValue As String = Text_NewPhrase.Text
 
-        Dim SoundROM_Existpath As String = SoundROMPath
-
-        Dim buffer32 As Byte() = File.ReadAllBytes(SoundROM_Existpath)
+        Dim buffer32 As Byte() = File.ReadAllBytes(SoundROMPath)
         Dim Table_offset32 As Integer = BitConverter.ToInt32(buffer32, buffer32.Length - 32)
 
-        Dim Data_EventAdrs_org_dec32(Text_NewPhraceValue - 1) As Integer '[Exist path]
-        Dim Data_EventOfs_org_dec32(Text_NewPhraceValue - 1) As Integer '[Exist path]
-        Dim Data_EventLen_org_dec32(Text_NewPhraceValue - 1) As Integer '[Exist path]
+        Dim Data_EventAdrs_org_dec32(Text_NewPhraseValue - 1) As Integer '[Exist path]
+        Dim Data_EventOfs_org_dec32(Text_NewPhraseValue - 1) As Integer '[Exist path]
+        Dim Data_EventLen_org_dec32(Text_NewPhraseValue - 1) As Integer '[Exist path]
 
 
-        For i As Integer = 0 To Text_NewPhraceValue - 1
+        For i As Integer = 0 To Text_NewPhraseValue - 1
 
             Data_EventAdrs_org_dec32(i) = Table_offset32 + (2 * 4 * i)
             Data_EventOfs_org_dec32(i) = BitConverter.ToInt32(buffer32, Data_EventAdrs_org_dec32(i))
@@ -174,26 +163,23 @@ Public Class Additional_SoundROM_Update
         Next
 
         Dim EOV_offset_exist_dec_hex = BitConverter.ToInt32(buffer32, buffer32.Length - 16)
-        Dim soundrom_exist = System.IO.File.ReadAllBytes(SoundROMPath)
         ' The index simplifies to the existing phrase count minus one. With 120 new and 100
         ' existing phrases it reads entry 99, the last phrase the two images share.
-        Dim soundrom_exist_length As Integer = Data_EventOfs_org_dec32(Text_NewPhraceValue - 1 - (Text_NewPhraceValue - Text_ExistPhrase.Text)) + Data_EventLen_org_dec32(Text_NewPhraceValue - 1 - (Text_NewPhraceValue - Text_ExistPhrase.Text))
+        Dim soundrom_exist_length As Integer = Data_EventOfs_org_dec32(Text_NewPhraseValue - 1 - (Text_NewPhraseValue - Text_ExistPhrase.Text)) + Data_EventLen_org_dec32(Text_NewPhraseValue - 1 - (Text_NewPhraseValue - Text_ExistPhrase.Text))
 
 
         Dim soundrom_exist_part(soundrom_exist_length - 1) As Byte
 
-        Array.Copy(soundrom_exist, 0, soundrom_exist_part, 0, soundrom_exist_length)
+        Array.Copy(buffer32, 0, soundrom_exist_part, 0, soundrom_exist_length)
 
-        Me.Name = (AdditionalUpdateFolder_Path + "NewEOV_org_part.bin")
-        File.WriteAllBytes(Me.Name, soundrom_exist_part)
+        File.WriteAllBytes(AdditionalUpdateFolder_Path + "NewEOV_org_part.bin", soundrom_exist_part)
 
         Dim soundrom_new_length As Integer = BitConverter.ToInt32(buffer32, EOV_offset_exist_dec_hex)
         Dim soundrom_new_part(soundrom_new_length - 1) As Byte
 
-        Array.Copy(soundrom_exist, 0, soundrom_new_part, 0, soundrom_new_length)
+        Array.Copy(buffer32, 0, soundrom_new_part, 0, soundrom_new_length)
 
-        Me.Name = (AdditionalUpdateFolder_Path + "NewEOV.bin")
-        File.WriteAllBytes(Me.Name, soundrom_new_part)
+        File.WriteAllBytes(AdditionalUpdateFolder_Path + "NewEOV.bin", soundrom_new_part)
 
         Dim soundrom_new_sector As String = Combobox_Sector.Text
 
@@ -205,10 +191,9 @@ Public Class Additional_SoundROM_Update
         Dim soundrom_update_part(soundrom_update_part_length - 1) As Byte
         Dim update_startadress As Integer = ((soundrom_new_length \ CLng(soundrom_new_sector)) * soundrom_new_sector)
 
-        Array.Copy(soundrom_exist, update_startadress, soundrom_update_part, 0, soundrom_update_part_length)
+        Array.Copy(buffer32, update_startadress, soundrom_update_part, 0, soundrom_update_part_length)
 
-        Me.Name = (AdditionalUpdateFolder_Path + "AdditionalEOV.bin")
-        File.WriteAllBytes(Me.Name, soundrom_update_part)
+        File.WriteAllBytes(AdditionalUpdateFolder_Path + "AdditionalEOV.bin", soundrom_update_part)
 
         ' The start address is kept as a decimal string, and Hex turns it into the batch argument,
         ' e.g. 8192 becomes "2000".
@@ -218,19 +203,12 @@ Public Class Additional_SoundROM_Update
         Dim file1 As String = AdditionalUpdateFolder_Path + "ExistEOV.bin"
         Dim file2 As String = AdditionalUpdateFolder_Path + "NewEOV_org_part.bin"
 
-        Dim fi1 As New System.IO.FileInfo(file1)
-        Dim fi2 As New System.IO.FileInfo(file2)
-
         'ファイルを開く
         Dim fs1 As FileStream = Nothing
         Dim fs2 As FileStream = Nothing
-        Dim r1 As BinaryReader = Nothing
-        Dim r2 As BinaryReader = Nothing
 
         fs1 = File.Open(file1, FileMode.Open, FileAccess.Read)
         fs2 = File.Open(file2, FileMode.Open, FileAccess.Read)
-        r1 = New BinaryReader(fs1)
-        r2 = New BinaryReader(fs2)
 
         'すべてのバイトを一つひとつ読み込んで比較する
         Dim flag As Boolean = True
@@ -248,8 +226,6 @@ Public Class Additional_SoundROM_Update
         ' GoUpdate test it against "True".
         compare_result = flag
         'ファイルを閉じる
-        r1.Close()
-        r2.Close()
         fs1.Close()
         fs2.Close()
 
