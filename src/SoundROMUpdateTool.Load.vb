@@ -308,8 +308,7 @@ Partial Public Class SoundROMUpdateTool
                 ' A mismatch only shows a message and loading continues. A folder with a .bin but
                 ' no .txt also triggers it, because the playlist name is still "-----".
                 If (PresetPlaylistName(i) <> PresetSoundRomName(i)) Then
-                    Dim result As DialogResult
-                    result = MessageBox.Show("preset ROM name and playlist name should be same, please check " & PresetDemoFolder(i) & "Folder", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    MessageBox.Show("preset ROM name and playlist name should be same, please check " & PresetDemoFolder(i) & "Folder", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 End If
 
             End If
@@ -350,12 +349,12 @@ Partial Public Class SoundROMUpdateTool
                             NumOfSentenceInfo = ""
                             NumOfPhraseInfo = ""
                         End If
-                        ArrTextBox_TimeStamp(i).Text = CStr(TimeStampInfo)
+                        ArrTextBox_TimeStamp(i).Text = TimeStampInfo
                         ' Val("") is 0, and "#,###" formats 0 as an empty string, so a missing ROM
                         ' shows a blank size. Example: 1048576 shows as "1,048,576".
                         ArrTextBox_SoundROMSize(i).Text = Format(Val(SoundROMSizeInfo), "#,###")
-                        ArrTextBox_Sentences(i).Text = CStr(NumOfSentenceInfo)
-                        ArrTextBox_Phrases(i).Text = CStr(NumOfPhraseInfo)
+                        ArrTextBox_Sentences(i).Text = NumOfSentenceInfo
+                        ArrTextBox_Phrases(i).Text = NumOfPhraseInfo
                     End If
                 End If
             Next

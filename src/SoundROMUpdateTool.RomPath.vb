@@ -28,7 +28,7 @@ Partial Public Class SoundROMUpdateTool
             set_path_browse = 1
             ROM_Path(demo_number) = bf.FileName
 
-            ArrComboBox_path(CInt(demo_number)).Text = ROM_Path(demo_number)
+            ArrComboBox_path(demo_number).Text = ROM_Path(demo_number)
 
             ' The playlist is found by swapping folder and extension. For example
             ' ...\ROMImage\demo.bin becomes ...\PlayList\demo.txt.
@@ -41,12 +41,12 @@ Partial Public Class SoundROMUpdateTool
             NumOfSentenceInfo = SoundROMInfo.Item3
             NumOfPhraseInfo = SoundROMInfo.Item4
 
-            ArrTextBox_TimeStamp(CInt(demo_number)).Text = TimeStampInfo
+            ArrTextBox_TimeStamp(demo_number).Text = TimeStampInfo
             ' Val turns "1048576" into 1,048,576 for display. An empty or non-numeric size gives
             ' 0, and "#,###" formats 0 as an empty string.
-            ArrTextBox_SoundROMSize(CInt(demo_number)).Text = Format(Val(SoundROMSizeInfo), "#,###")
-            ArrTextBox_Sentences(CInt(demo_number)).Text = NumOfSentenceInfo
-            ArrTextBox_Phrases(CInt(demo_number)).Text = NumOfPhraseInfo
+            ArrTextBox_SoundROMSize(demo_number).Text = Format(Val(SoundROMSizeInfo), "#,###")
+            ArrTextBox_Sentences(demo_number).Text = NumOfSentenceInfo
+            ArrTextBox_Phrases(demo_number).Text = NumOfPhraseInfo
 
             If File.Exists(playlist_path) Then
 
@@ -61,29 +61,29 @@ Partial Public Class SoundROMUpdateTool
                         ' 14 skips "PLAY_LIST_CH0," (13 characters and the comma). A matching line
                         ' shorter than that throws.
                         ArrTextBox_playlist_CH0(demo_number).Text = stArrayin.Substring(14)
-                        sw1.WriteLine("PLAY_LIST_CH0," + ArrTextBox_playlist_CH0(CInt(demo_number)).Text)
+                        sw1.WriteLine("PLAY_LIST_CH0," + ArrTextBox_playlist_CH0(demo_number).Text)
 
                     ElseIf (stArrayin.IndexOf("PLAY_LIST_CH1") >= 0) Then
-                        ArrTextBox_playlist_CH1(CInt(demo_number)).Text = stArrayin.Substring(14)
-                        sw1.WriteLine("PLAY_LIST_CH1," + ArrTextBox_playlist_CH1(CInt(demo_number)).Text)
+                        ArrTextBox_playlist_CH1(demo_number).Text = stArrayin.Substring(14)
+                        sw1.WriteLine("PLAY_LIST_CH1," + ArrTextBox_playlist_CH1(demo_number).Text)
 
                     ElseIf (stArrayin.IndexOf("VOLUME_CH0") >= 0) Then
                         ' 11 skips "VOLUME_CH0,". The raw value is written back unchanged and only
                         ' the combo shows the converted dB text.
-                        ArrComboBox_Vol_CH0(CInt(demo_number)).Text = Set_VOLUME_value2db(stArrayin.Substring(11))
+                        ArrComboBox_Vol_CH0(demo_number).Text = Set_VOLUME_value2db(stArrayin.Substring(11))
                         sw1.WriteLine("VOLUME_CH0," + stArrayin.Substring(11))
 
                     ElseIf (stArrayin.IndexOf("VOLUME_CH1") >= 0) Then
-                        ArrComboBox_Vol_CH1(CInt(demo_number)).Text = Set_VOLUME_value2db(stArrayin.Substring(11))
+                        ArrComboBox_Vol_CH1(demo_number).Text = Set_VOLUME_value2db(stArrayin.Substring(11))
                         sw1.WriteLine("VOLUME_CH1," + stArrayin.Substring(11))
 
                     ElseIf (stArrayin.IndexOf("SPEED") >= 0) Then
                         ' 6 skips "SPEED," and likewise "PITCH," below.
-                        ArrComboBox_Speed(CInt(demo_number)).Text = Set_SPEED_value2percent(stArrayin.Substring(6))
+                        ArrComboBox_Speed(demo_number).Text = Set_SPEED_value2percent(stArrayin.Substring(6))
                         sw1.WriteLine("SPEED," + stArrayin.Substring(6))
 
                     ElseIf (stArrayin.IndexOf("PITCH") >= 0) Then
-                        ArrComboBox_Pitch(CInt(demo_number)).Text = Set_PITCH_value2percent(stArrayin.Substring(6))
+                        ArrComboBox_Pitch(demo_number).Text = Set_PITCH_value2percent(stArrayin.Substring(6))
                         sw1.WriteLine("PITCH," + stArrayin.Substring(6))
                     Else
                         ' Lines without a known key are copied through as they are, so the saved
@@ -161,7 +161,7 @@ Partial Public Class SoundROMUpdateTool
         NumOfSentenceInfo = ""
         NumOfPhraseInfo = ""
 
-        If ArrComboBox_path(demo_number).Text = "-----" Or ArrComboBox_path(CInt(demo_number)).Text = "" Then
+        If ArrComboBox_path(demo_number).Text = "-----" Or ArrComboBox_path(demo_number).Text = "" Then
             playlist_CH0(demo_number) = "-----"
             playlist_CH1(demo_number) = "-----"
             volume_CH0(demo_number) = "-----"
@@ -173,30 +173,30 @@ Partial Public Class SoundROMUpdateTool
             NumOfSentenceInfo = ""
             NumOfPhraseInfo = ""
 
-        ElseIf ArrComboBox_path(CInt(demo_number)).Text = PresetSoundRomName(CInt(demo_number)) Then
+        ElseIf ArrComboBox_path(demo_number).Text = PresetSoundRomName(demo_number) Then
 
             ' For a preset, both playlist boxes show the preset name. Only volume, speed and pitch
             ' come from the preset .txt, and the preset .txt and .bin must sit in PresetDemoFolder
             ' under that name.
-            playlist_CH0(demo_number) = PresetSoundRomName(CInt(demo_number))
-            playlist_CH1(demo_number) = PresetSoundRomName(CInt(demo_number))
+            playlist_CH0(demo_number) = PresetSoundRomName(demo_number)
+            playlist_CH1(demo_number) = PresetSoundRomName(demo_number)
 
-            Dim stArray As String() = File.ReadAllLines(PresetDemoFolder(CInt(demo_number)) & "\" & ArrComboBox_path(CInt(demo_number)).Text & ".txt")
+            Dim stArray As String() = File.ReadAllLines(PresetDemoFolder(demo_number) & "\" & ArrComboBox_path(demo_number).Text & ".txt")
 
             For Each stArrayin As String In stArray
                 If (stArrayin.IndexOf("VOLUME_CH0") >= 0) Then
-                    volume_CH0(CInt(demo_number)) = Set_VOLUME_value2db(stArrayin.Substring(11))
+                    volume_CH0(demo_number) = Set_VOLUME_value2db(stArrayin.Substring(11))
                 ElseIf (stArrayin.IndexOf("VOLUME_CH1") >= 0) Then
-                    volume_CH1(CInt(demo_number)) = Set_VOLUME_value2db(stArrayin.Substring(11))
+                    volume_CH1(demo_number) = Set_VOLUME_value2db(stArrayin.Substring(11))
                 ElseIf (stArrayin.IndexOf("SPEED") >= 0) Then
-                    speed_CH0(CInt(demo_number)) = Set_SPEED_value2percent(stArrayin.Substring(6))
+                    speed_CH0(demo_number) = Set_SPEED_value2percent(stArrayin.Substring(6))
                 ElseIf (stArrayin.IndexOf("PITCH") >= 0) Then
-                    pitch_CH0(CInt(demo_number)) = Set_PITCH_value2percent(stArrayin.Substring(6))
+                    pitch_CH0(demo_number) = Set_PITCH_value2percent(stArrayin.Substring(6))
                 End If
             Next
 
             'SoundROM file info.
-            SoundROMInfo = Get_ROMinfo(PresetDemoFolder(CInt(demo_number)) & "\" & ArrComboBox_path(CInt(demo_number)).Text & ".bin")
+            SoundROMInfo = Get_ROMinfo(PresetDemoFolder(demo_number) & "\" & ArrComboBox_path(demo_number).Text & ".bin")
             TimeStampInfo = SoundROMInfo.Item1
             SoundROMSizeInfo = SoundROMInfo.Item2
             NumOfSentenceInfo = SoundROMInfo.Item3
@@ -243,17 +243,17 @@ Partial Public Class SoundROMUpdateTool
 
         ' Everything is written to the controls in one place, so all three branches end with the
         ' same display update.
-        ArrTextBox_playlist_CH0(CInt(demo_number)).Text = playlist_CH0(demo_number)
-        ArrTextBox_playlist_CH1(CInt(demo_number)).Text = playlist_CH1(demo_number)
-        ArrComboBox_Vol_CH0(CInt(demo_number)).Text = volume_CH0(CInt(demo_number))
-        ArrComboBox_Vol_CH1(CInt(demo_number)).Text = volume_CH1(CInt(demo_number))
-        ArrComboBox_Speed(CInt(demo_number)).Text = speed_CH0(CInt(demo_number))
-        ArrComboBox_Pitch(CInt(demo_number)).Text = pitch_CH0(CInt(demo_number))
+        ArrTextBox_playlist_CH0(demo_number).Text = playlist_CH0(demo_number)
+        ArrTextBox_playlist_CH1(demo_number).Text = playlist_CH1(demo_number)
+        ArrComboBox_Vol_CH0(demo_number).Text = volume_CH0(demo_number)
+        ArrComboBox_Vol_CH1(demo_number).Text = volume_CH1(demo_number)
+        ArrComboBox_Speed(demo_number).Text = speed_CH0(demo_number)
+        ArrComboBox_Pitch(demo_number).Text = pitch_CH0(demo_number)
 
-        ArrTextBox_TimeStamp(CInt(demo_number)).Text = TimeStampInfo
-        ArrTextBox_SoundROMSize(CInt(demo_number)).Text = Format(Val(SoundROMSizeInfo), "#,###")
-        ArrTextBox_Sentences(CInt(demo_number)).Text = NumOfSentenceInfo
-        ArrTextBox_Phrases(CInt(demo_number)).Text = NumOfPhraseInfo
+        ArrTextBox_TimeStamp(demo_number).Text = TimeStampInfo
+        ArrTextBox_SoundROMSize(demo_number).Text = Format(Val(SoundROMSizeInfo), "#,###")
+        ArrTextBox_Sentences(demo_number).Text = NumOfSentenceInfo
+        ArrTextBox_Phrases(demo_number).Text = NumOfPhraseInfo
 
     End Sub
     '------------------------------------------------------------------------------------
@@ -307,8 +307,8 @@ Partial Public Class SoundROMUpdateTool
         Dim stArrayin As String
 
         For Each stArrayin In stArray
-            If (stArrayin.IndexOf(ProjectName(CInt(demo_number))) >= 0) Then
-                sw.WriteLine(Project_Description(CInt(demo_number)) + ArrComboBox_path(CInt(demo_number)).Text)
+            If (stArrayin.IndexOf(ProjectName(demo_number)) >= 0) Then
+                sw.WriteLine(Project_Description(demo_number) + ArrComboBox_path(demo_number).Text)
             ElseIf stArrayin <> "" Then
                 sw.WriteLine(stArrayin)
             End If

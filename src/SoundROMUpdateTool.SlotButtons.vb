@@ -23,9 +23,9 @@ Partial Public Class SoundROMUpdateTool
                         ' line is tested against the keys in this order. DIPSW and ROM address
                         ' entries are written as whole stored lines, not as a key plus a value.
                         If line.IndexOf("DIPSW_LANG,") >= 0 Then
-                            sw.WriteLine((playlist_DIPSW(demo_number)))
+                            sw.WriteLine(playlist_DIPSW(demo_number))
                         ElseIf line.IndexOf("ROM_ADRS,") >= 0 Then
-                            sw.WriteLine((playlist_ADRS(demo_number)))
+                            sw.WriteLine(playlist_ADRS(demo_number))
                         ElseIf line.IndexOf("VOLUME_CH0") >= 0 Then
                             sw.WriteLine("VOLUME_CH0," & Set_VOLUME_db2value(ArrComboBox_Vol_CH0(demo_number).Text))
                         ElseIf line.IndexOf("VOLUME_CH1") >= 0 Then
@@ -54,9 +54,9 @@ Partial Public Class SoundROMUpdateTool
                         Dim content() As String = File.ReadAllLines(CustomFolderPath(demo_number) & "\playlist.txt", Encoding.GetEncoding("shift_jis"))
                         For Each line In content
                             If line.IndexOf("DIPSW_LANG,") >= 0 Then
-                                sw.WriteLine((playlist_DIPSW(demo_number)))
+                                sw.WriteLine(playlist_DIPSW(demo_number))
                             ElseIf line.IndexOf("ROM_ADRS,") >= 0 Then
-                                sw.WriteLine((playlist_ADRS(demo_number)))
+                                sw.WriteLine(playlist_ADRS(demo_number))
                             ElseIf line.IndexOf("PLAY_LIST_CH0") >= 0 Then
                                 sw.WriteLine("PLAY_LIST_CH0," & ArrTextBox_playlist_CH0(demo_number).Text)
                             ElseIf line.IndexOf("PLAY_LIST_CH1") >= 0 Then
@@ -99,9 +99,7 @@ Partial Public Class SoundROMUpdateTool
     ''' unpack by position.
     ''' </summary>
     Public Function Get_ROMinfo(SoundROMPath As String) As Tuple(Of String, Long, Integer, Integer, Integer, Integer)
-        Dim p As String = SoundROMPath
-
-        Dim fs As New FileStream(p, FileMode.Open, FileAccess.Read)
+        Dim fs As New FileStream(SoundROMPath, FileMode.Open, FileAccess.Read)
 
         Dim data() As Byte
         ReDim data(fs.Length - 1)

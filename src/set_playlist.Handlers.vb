@@ -7,9 +7,6 @@ Partial Public Class set_playlist
     ''' </summary>
     Private Sub set_playlist_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
-        Dim ArrStrDemo() As String = {"Demo0", "Demo1", "Demo2", "Demo3", "Demo4", "Demo5", Nothing, Nothing}
-        ArrStrDemo(6) = "Demo6"
-
         '全てのチェックボックスをまとめて配列化(CH0)
         CheckBox_playlist_CH0 = {
             CheckBox0_playlist_CH0_1,  'ダミー
