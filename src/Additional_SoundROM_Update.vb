@@ -292,10 +292,8 @@ Public Class Additional_SoundROM_Update
 
         If compare_result = "True" Then
 
-            Dim langsetting As String = "DIPSW_LANG," + demo_number_add
-            ' For demo "3" this gives 0x00300000, so each single-digit slot starts on its own
-            ' 0x100000 boundary.
-            Dim startadrs As String = "ROM_ADRS,0x00" + demo_number_add + "00000"
+            Dim langsetting As String = SoundROMUpdateTool.playlist_DIPSW(demo_number_add)
+            Dim startadrs As String = SoundROMUpdateTool.playlist_ADRS(demo_number_add)
 
             If System.IO.File.Exists(beforeplaylistpath) Then
 

@@ -9,9 +9,9 @@ Partial Public Class SoundROMUpdateTool
         Dim lines() As String = System.IO.File.ReadAllLines(configfile, System.Text.Encoding.GetEncoding("shift_jis"))
         For Each line As String In lines
             If (line.IndexOf("Demo" & demo_number) >= 0) Then
-                ' The path is the text after a fixed 26-character prefix, and the last line
+                ' The path is the text after the slot's Project_Description, and the last line
                 ' containing "DemoN" wins. If no line matches, getSelected_soundROM stays empty.
-                getSelected_soundROM = line.Substring(26)
+                getSelected_soundROM = line.Substring(Project_Description(demo_number).Length)
             End If
         Next
         ' A selection that differs from the saved configuration blocks the read-back, so the form

@@ -204,11 +204,11 @@ Partial Public Class SoundROMUpdateTool
         set_last_soundROM = ArrComboBox_path(demo_number).Text
 
         ' The saved ROM is taken from the last config line containing "Demo" plus the unit number,
-        ' from character 26 on. A matching line shorter than 26 characters throws.
+        ' after the unit's Project_Description. A matching line shorter than that throws.
         Dim content() As String = File.ReadAllLines(configfile, Encoding.GetEncoding("shift_jis"))
         For Each line In content
             If line.IndexOf("Demo" & demo_number) >= 0 Then
-                getSelected_soundROM = line.Substring(26)
+                getSelected_soundROM = line.Substring(Project_Description(demo_number).Length)
             End If
         Next
         ' The merged file is rebuilt from scratch on each call, with units appended in order 0 to
@@ -380,7 +380,7 @@ Partial Public Class SoundROMUpdateTool
         Dim content() As String = File.ReadAllLines(configfile, Encoding.GetEncoding("shift_jis"))
         For Each line In content
             If line.IndexOf("Demo" & demo_number) >= 0 Then
-                getSelected_soundROM = line.Substring(26)
+                getSelected_soundROM = line.Substring(Project_Description(demo_number).Length)
             End If
         Next
 
