@@ -1,4 +1,4 @@
-''' <summary>Jobs 5 (Write) and 8 (Read Out), against the board's stand-ins.</summary>
+''' <summary>Write and Read Out, against the board's stand-ins.</summary>
 Public Class BoardTests
     Inherits ProgramFolder
 

@@ -1,4 +1,4 @@
-''' <summary>Jobs 2 (Search), 3 (choose), 4 (Save), 6 (Set Playlist), 7 (Setting) and 9 (Back to Initial).</summary>
+''' <summary>Search, choosing a slot's ROM, Save, Set Playlist, Setting and Back to Initial.</summary>
 Public Class SlotTests
     Inherits ProgramFolder
 

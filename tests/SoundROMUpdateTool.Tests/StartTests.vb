@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 (Start) and 10 (Close).</summary>
+''' <summary>Start and Close.</summary>
 Public Class StartTests
     Inherits ProgramFolder
 

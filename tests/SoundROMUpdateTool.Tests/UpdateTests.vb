@@ -1,4 +1,4 @@
-''' <summary>Job 11 (Additional SoundROM Update), from a slot's update button.</summary>
+''' <summary>Additional SoundROM Update, from a slot's update button.</summary>
 Public Class UpdateTests
     Inherits ProgramFolder
 
