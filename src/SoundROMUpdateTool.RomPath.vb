@@ -208,7 +208,7 @@ Partial Public Class SoundROMUpdateTool
             ' only dashes and empty info.
             If File.Exists(playlist_path) Then
 
-                Dim stArray As String() = File.ReadAllLines(CustomFolderPath(demo_number) & "\playlist.txt")
+                Dim stArray As String() = File.ReadAllLines(playlist_path)
 
                 For Each stArrayin As String In stArray
                     If (stArrayin.IndexOf("PLAY_LIST_CH0") >= 0) Then

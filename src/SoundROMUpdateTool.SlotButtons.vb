@@ -49,45 +49,43 @@ Partial Public Class SoundROMUpdateTool
                 End If
             Else
                 If File.Exists(CustomFolderPath(demo_number) & "\playlist.txt") Then
-                    If File.Exists(CustomFolderPath(demo_number) & "\playlist.txt") Then
-                        Dim sw = New System.IO.StreamWriter(CustomFolderPath(demo_number) & "\playlist1.txt", False, Encoding.GetEncoding("shift_jis"))
-                        Dim content() As String = File.ReadAllLines(CustomFolderPath(demo_number) & "\playlist.txt", Encoding.GetEncoding("shift_jis"))
-                        For Each line In content
-                            If line.IndexOf("DIPSW_LANG,") >= 0 Then
-                                sw.WriteLine(playlist_DIPSW(demo_number))
-                            ElseIf line.IndexOf("ROM_ADRS,") >= 0 Then
-                                sw.WriteLine(playlist_ADRS(demo_number))
-                            ElseIf line.IndexOf("PLAY_LIST_CH0") >= 0 Then
-                                sw.WriteLine("PLAY_LIST_CH0," & ArrTextBox_playlist_CH0(demo_number).Text)
-                            ElseIf line.IndexOf("PLAY_LIST_CH1") >= 0 Then
-                                sw.WriteLine("PLAY_LIST_CH1," & ArrTextBox_playlist_CH1(demo_number).Text)
-                            ElseIf line.IndexOf("VOLUME_CH0") >= 0 Then
-                                sw.WriteLine("VOLUME_CH0," & Set_VOLUME_db2value(ArrComboBox_Vol_CH0(demo_number).Text))
-                            ElseIf line.IndexOf("VOLUME_CH1") >= 0 Then
-                                sw.WriteLine("VOLUME_CH1," & Set_VOLUME_db2value(ArrComboBox_Vol_CH1(demo_number).Text))
-                            ElseIf line.IndexOf("SPEED") >= 0 Then
-                                sw.WriteLine("SPEED," & Set_SPEED_percent2value(ArrComboBox_Speed(demo_number).Text))
-                            ElseIf line.IndexOf("PITCH") >= 0 Then
-                                sw.WriteLine("PITCH," & Set_PITCH_percent2value(ArrComboBox_Pitch(demo_number).Text))
-                            Else
-                                sw.WriteLine(line)
-                            End If
-                        Next
-                        File.Delete(CustomFolderPath(demo_number) & "\playlist.txt")
-                        sw.Close()
-                        File.Move(CustomFolderPath(demo_number) & "\playlist1.txt", CustomFolderPath(demo_number) & "\playlist.txt")
+                    Dim sw = New System.IO.StreamWriter(CustomFolderPath(demo_number) & "\playlist1.txt", False, Encoding.GetEncoding("shift_jis"))
+                    Dim content() As String = File.ReadAllLines(CustomFolderPath(demo_number) & "\playlist.txt", Encoding.GetEncoding("shift_jis"))
+                    For Each line In content
+                        If line.IndexOf("DIPSW_LANG,") >= 0 Then
+                            sw.WriteLine(playlist_DIPSW(demo_number))
+                        ElseIf line.IndexOf("ROM_ADRS,") >= 0 Then
+                            sw.WriteLine(playlist_ADRS(demo_number))
+                        ElseIf line.IndexOf("PLAY_LIST_CH0") >= 0 Then
+                            sw.WriteLine("PLAY_LIST_CH0," & ArrTextBox_playlist_CH0(demo_number).Text)
+                        ElseIf line.IndexOf("PLAY_LIST_CH1") >= 0 Then
+                            sw.WriteLine("PLAY_LIST_CH1," & ArrTextBox_playlist_CH1(demo_number).Text)
+                        ElseIf line.IndexOf("VOLUME_CH0") >= 0 Then
+                            sw.WriteLine("VOLUME_CH0," & Set_VOLUME_db2value(ArrComboBox_Vol_CH0(demo_number).Text))
+                        ElseIf line.IndexOf("VOLUME_CH1") >= 0 Then
+                            sw.WriteLine("VOLUME_CH1," & Set_VOLUME_db2value(ArrComboBox_Vol_CH1(demo_number).Text))
+                        ElseIf line.IndexOf("SPEED") >= 0 Then
+                            sw.WriteLine("SPEED," & Set_SPEED_percent2value(ArrComboBox_Speed(demo_number).Text))
+                        ElseIf line.IndexOf("PITCH") >= 0 Then
+                            sw.WriteLine("PITCH," & Set_PITCH_percent2value(ArrComboBox_Pitch(demo_number).Text))
+                        Else
+                            sw.WriteLine(line)
+                        End If
+                    Next
+                    File.Delete(CustomFolderPath(demo_number) & "\playlist.txt")
+                    sw.Close()
+                    File.Move(CustomFolderPath(demo_number) & "\playlist1.txt", CustomFolderPath(demo_number) & "\playlist.txt")
 
-                        ' Custom ROMs also get their info fields saved, using the same
-                        ' temporary-file swap as the playlist.
-                        Dim sw2 = New System.IO.StreamWriter(CustomFolderPath(demo_number) & "\SoundROM_Info1.txt", False, Encoding.GetEncoding("shift_jis"))
-                        sw2.WriteLine("TimeStamp," & ArrTextBox_TimeStamp(demo_number).Text)
-                        sw2.WriteLine("SoundROMSize," & ArrTextBox_SoundROMSize(demo_number).Text)
-                        sw2.WriteLine("Sentences," & ArrTextBox_Sentences(demo_number).Text)
-                        sw2.WriteLine("Phrases," & ArrTextBox_Phrases(demo_number).Text)
-                        File.Delete(CustomFolderPath(demo_number) & "\SoundROM_Info.txt")
-                        sw2.Close()
-                        File.Move(CustomFolderPath(demo_number) & "\SoundROM_Info1.txt", CustomFolderPath(demo_number) & "\SoundROM_Info.txt")
-                    End If
+                    ' Custom ROMs also get their info fields saved, using the same
+                    ' temporary-file swap as the playlist.
+                    Dim sw2 = New System.IO.StreamWriter(CustomFolderPath(demo_number) & "\SoundROM_Info1.txt", False, Encoding.GetEncoding("shift_jis"))
+                    sw2.WriteLine("TimeStamp," & ArrTextBox_TimeStamp(demo_number).Text)
+                    sw2.WriteLine("SoundROMSize," & ArrTextBox_SoundROMSize(demo_number).Text)
+                    sw2.WriteLine("Sentences," & ArrTextBox_Sentences(demo_number).Text)
+                    sw2.WriteLine("Phrases," & ArrTextBox_Phrases(demo_number).Text)
+                    File.Delete(CustomFolderPath(demo_number) & "\SoundROM_Info.txt")
+                    sw2.Close()
+                    File.Move(CustomFolderPath(demo_number) & "\SoundROM_Info1.txt", CustomFolderPath(demo_number) & "\SoundROM_Info.txt")
                 End If
             End If
         End If

@@ -133,16 +133,11 @@ Partial Public Class set_playlist
 
         'chデータをすべて削除して、コンボボックスの文字列を分解してデータを表示
 
-        strSelected_CH0 = ""
-        strSelected_CH1 = ""
         ' Wrapping the stored text in slashes puts a "/" before the first entry too, so every
         ' number is bounded on both sides. For "1/3/12/" this gives "/1/3/12//", where "/1/"
         ' matches sound 1 but not 12 or 21.
         strSelected_CH0 = "/" & SoundROMUpdateTool.ArrTextBox_playlist_CH0(demo_number).Text & "/"
         strSelected_CH1 = "/" & SoundROMUpdateTool.ArrTextBox_playlist_CH1(demo_number).Text & "/"
-
-        Dim strarrplaylist_CH0(50) As String
-        Dim strarrplaylist_CH1(50) As String
 
         Dim strsrch As String
         For i = 1 To 50
