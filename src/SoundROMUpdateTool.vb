@@ -40,8 +40,8 @@ Partial Public Class SoundROMUpdateTool
     Dim ArrTextBox_Phrases() As TextBox
 
     ''' <summary>
-    ''' Three volume groups exist: CH0, CH1, and one with no channel suffix. Code using one group
-    ''' does not update the others.
+    ''' The CH0 and CH1 volume boxes of each slot, and the same boxes all together (without a
+    ''' channel suffix), through which their lists are filled.
     ''' </summary>
     Dim ArrComboBox_Vol_CH0() As ComboBox
     Dim ArrComboBox_Vol_CH1() As ComboBox
